@@ -1,0 +1,54 @@
+Partial Class CustomerExtractForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl自由区分2 As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分1 As System.Windows.Forms.Label
+    Friend WithEvents lbl誕生月 As System.Windows.Forms.Label
+    Friend WithEvents lbl抽出リスト As System.Windows.Forms.Label
+    Friend WithEvents lbl商圏 As System.Windows.Forms.Label
+    Friend WithEvents lbl担当者 As System.Windows.Forms.Label
+    Friend WithEvents lbl加入店舗 As System.Windows.Forms.Label
+    Friend WithEvents lbl加入店舗F As System.Windows.Forms.Label
+    Friend WithEvents lbl加入店舗T As System.Windows.Forms.Label
+    Friend WithEvents lbl担当者F As System.Windows.Forms.Label
+    Friend WithEvents lbl担当者T As System.Windows.Forms.Label
+    Friend WithEvents lbl地区F As System.Windows.Forms.Label
+    Friend WithEvents lbl地区T As System.Windows.Forms.Label
+    Friend WithEvents lblランクF As System.Windows.Forms.Label
+    Friend WithEvents lblランクT As System.Windows.Forms.Label
+    Friend WithEvents lbl商圏F As System.Windows.Forms.Label
+    Friend WithEvents lbl商圏T As System.Windows.Forms.Label
+    Friend WithEvents lbl抽出リストF As System.Windows.Forms.Label
+    Friend WithEvents lbl抽出リストT As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分1F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分1T As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分2F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分2T As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分3F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分3T As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分4F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分4T As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分5F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分5T As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分6F As System.Windows.Forms.Label
+    Friend WithEvents lbl自由区分6T As System.Windows.Forms.Label
+    Friend WithEvents lbl職業F As System.Windows.Forms.Label
+    Friend WithEvents lbl職業T As System.Windows.Forms.Label
+    Friend WithEvents lbl売上日付から As System.Windows.Forms.Label
+    Friend WithEvents cbo売上日付T As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo売上日付F As System.Windows.Forms.ComboBox
+    Friend WithEvents txt売上日付T As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt売上日付F As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents lbl売上日付 As System.Windows.Forms.Label
+    Friend WithEvents lbl売上店舗から As System.Windows.Forms.Label
+    Friend WithEvents cbo売上店舗T As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo売上店舗F As System.Windows.Forms.ComboBox
+    Friend WithEvents txt売上店舗T As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt売上店舗F As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents lbl売上店舗 As System.Windows.Forms.Label
+    Friend WithEvents lbl売上店舗F As System.Windows.Forms.Label
+    Friend WithEvents lbl売上店舗T As System.Windows.Forms.Label
+    Friend WithEvents lbl売上部門から As System.Windows.Forms.Label
+    Friend WithEvents cbo売上部門T As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo売上部門F As System.Windows.Forms.ComboBox
+End Class

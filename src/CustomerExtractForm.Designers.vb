@@ -1,0 +1,4 @@
+Partial Class CustomerExtractForm
+    Inherits System.Windows.Forms.Form
+
+End Class
