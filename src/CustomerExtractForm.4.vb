@@ -60,7 +60,7 @@ Partial Public Class CustomerExtractForm
     ''' Runs only when mblnDBOpen is True. The user settings are written to Xml初期設定 before the
     ''' common end routine and the disconnect, and then the references are released.
     ''' </summary>
-    Private Sub mFrmKT1003_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub mFrmKT1003_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ''''' 終了処理 """""""""""""""""""""""""""""""""""""""""""""""""""""""""
         If mblnDBOpen Then
             ' The format "#0" always yields at least one digit, so 0 is saved as "0" and 123 as

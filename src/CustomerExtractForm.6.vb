@@ -131,17 +131,17 @@ Partial Public Class CustomerExtractForm
             ' looked up.
             If CInt(txt売上メーカーF.Text) > CInt(txt売上メーカーT.Text) Then
                 If wk.FncGET_MSG(16, 16) Then
-                    mcntFPstrMsg = wk.mstrMsg_1
+                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
                 End If
-                cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(5)
                 Me.txt売上メーカーT.Focus()
                 gblnERR_On = True
                 wk = Nothing
             Else
                 lngMkr = CInt(txt売上メーカーT.Text)
                 lbl売上メーカーT.Text = fncMaker_Nm_Get(lngMkr)
-                mcntFPstrMsg = ""
-                cntsubFP_Disp(5)
+                CntFP.mcntFPstrMsg = ""
+                CntFP.cntsubFP_Disp(5)
                 gblnERR_On = False
             End If
         End If
@@ -307,9 +307,9 @@ Partial Public Class CustomerExtractForm
             ' counts as greater than "10" and raises the order error.
             If CType(txt売上品番F.Text, String) > CType(txt売上品番T.Text, String) Then
                 If wk.FncGET_MSG(16, 16) Then
-                    mcntFPstrMsg = wk.mstrMsg_1
+                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
                 End If
-                cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(5)
                 Me.txt売上品番T.Focus()
                 gblnERR_On = True
                 wk = Nothing
@@ -317,8 +317,8 @@ Partial Public Class CustomerExtractForm
 
                 lngHIN = CType(txt売上品番T.Text, String)
                 lbl売上品番T.Text = fncHINBAN_Nm_Get(lngHIN)
-                mcntFPstrMsg = ""
-                cntsubFP_Disp(5)
+                CntFP.mcntFPstrMsg = ""
+                CntFP.cntsubFP_Disp(5)
                 gblnERR_On = False
             End If
         End If
@@ -438,9 +438,9 @@ Partial Public Class CustomerExtractForm
             ' nothing is cleared when the order is right.
             If CInt(txt売上回数F.Text) > CInt(txt売上回数T.Text) Then
                 If wk.FncGET_MSG(16, 16) Then
-                    mcntFPstrMsg = wk.mstrMsg_1
+                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
                 End If
-                cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(5)
                 Me.txt売上回数T.Focus()
                 gblnERR_On = True
                 wk = Nothing
@@ -505,9 +505,9 @@ Partial Public Class CustomerExtractForm
             ' Attributes have no name label, so only the order is checked.
             If CInt(txt売上属性F.Text) > CInt(txt売上属性T.Text) Then
                 If wk.FncGET_MSG(16, 16) Then
-                    mcntFPstrMsg = wk.mstrMsg_1
+                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
                 End If
-                cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(5)
                 Me.txt売上属性T.Focus()
                 gblnERR_On = True
                 wk = Nothing
@@ -577,17 +577,17 @@ Partial Public Class CustomerExtractForm
 
             If CInt(txt売上店舗F.Text) > CInt(txt売上店舗T.Text) Then
                 If wk.FncGET_MSG(16, 16) Then
-                    mcntFPstrMsg = wk.mstrMsg_1
+                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
                 End If
-                cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(5)
                 Me.txt売上店舗T.Focus()
                 gblnERR_On = True
                 wk = Nothing
             Else
                 lngTenpo = CInt(txt売上店舗T.Text)
                 lbl売上店舗T.Text = fncTenpo_Nm_Get(lngTenpo)
-                mcntFPstrMsg = ""
-                cntsubFP_Disp(5)
+                CntFP.mcntFPstrMsg = ""
+                CntFP.cntsubFP_Disp(5)
                 gblnERR_On = False
             End If
         End If

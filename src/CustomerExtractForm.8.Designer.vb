@@ -37,14 +37,14 @@ Partial Class CustomerExtractForm
     Friend WithEvents lbl売上日付から As System.Windows.Forms.Label
     Friend WithEvents cbo売上日付T As System.Windows.Forms.ComboBox
     Friend WithEvents cbo売上日付F As System.Windows.Forms.ComboBox
-    Friend WithEvents txt売上日付T As WelvolorTextBox.WelvolorTextBox
-    Friend WithEvents txt売上日付F As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt売上日付T As NnsTextBox.NnsTextBox
+    Friend WithEvents txt売上日付F As NnsTextBox.NnsTextBox
     Friend WithEvents lbl売上日付 As System.Windows.Forms.Label
     Friend WithEvents lbl売上店舗から As System.Windows.Forms.Label
     Friend WithEvents cbo売上店舗T As System.Windows.Forms.ComboBox
     Friend WithEvents cbo売上店舗F As System.Windows.Forms.ComboBox
-    Friend WithEvents txt売上店舗T As WelvolorTextBox.WelvolorTextBox
-    Friend WithEvents txt売上店舗F As WelvolorTextBox.WelvolorTextBox
+    Friend WithEvents txt売上店舗T As NnsTextBox.NnsTextBox
+    Friend WithEvents txt売上店舗F As NnsTextBox.NnsTextBox
     Friend WithEvents lbl売上店舗 As System.Windows.Forms.Label
     Friend WithEvents lbl売上店舗F As System.Windows.Forms.Label
     Friend WithEvents lbl売上店舗T As System.Windows.Forms.Label
