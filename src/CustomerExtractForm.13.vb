@@ -287,6 +287,7 @@ Partial Public Class CustomerExtractForm
                 gblnOutFlag = True
                 Me.Close()
             Case F出力
+                Call sub店舗売上集計_Set()
                 Call ExportCsv()
             Case F検索
                 Call subタグ処理()
