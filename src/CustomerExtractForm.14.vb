@@ -39,6 +39,11 @@ Partial Public Class CustomerExtractForm
         Dim strFrom As String = Replace(Replace(gcntTextBox(intItem * 2 - 1).Text, "/", ""), ",", "")
         Dim strTo As String = strFrom
         If gudt項目Data(intItem).mintToTxtFlag = 1 Then strTo = Replace(Replace(gcntTextBox(intItem * 2).Text, "/", ""), ",", "")
+        ' A row left at its initial range, as a customer row at 0 to its top, does not filter.
+        With gudt項目Data(intItem)
+            If intItem = C_売上品番 AndAlso strFrom = .mstrInitFrom AndAlso strTo = .mstrInitTo Then Return ""
+            If intItem <> C_売上品番 AndAlso Val(strFrom) = .mlngInitFrom AndAlso Val(strTo) = .mlngInitTo Then Return ""
+        End With
         If intItem = C_売上品番 Then
             gcmdMate.Parameters.AddWithValue("F" & intItem, strFrom)
             gcmdMate.Parameters.AddWithValue("T" & intItem, strTo)

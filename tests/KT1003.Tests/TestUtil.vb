@@ -27,8 +27,8 @@ Public Module TestUtil
         End Using
     End Sub
 
-    ''' <summary>Opens the main form as the start does, on fresh process-wide objects (a close releases them).</summary>
-    Public Function OpenForm() As CustomerExtractForm
+    ''' <summary>Fresh process-wide objects, as at the program's start (a close releases them).</summary>
+    Public Sub Reset()
         gobjCommDB = New clsCommDB.mclsCommDB
         gobjTenpo = New clsTENPO.mclsTENPO
         gobjTanto = New clsTANTO.mclsTANTO
@@ -47,6 +47,11 @@ Public Module TestUtil
         gblnOutFlag = False
         Array.Clear(gudt項目Data, 0, gudt項目Data.Length)
         Array.Clear(gcntTextBox, 0, gcntTextBox.Length)
+    End Sub
+
+    ''' <summary>Opens the main form as the start does.</summary>
+    Public Function OpenForm() As CustomerExtractForm
+        Reset()
         Dim frm As New CustomerExtractForm
         frm.Show()
         Application.DoEvents()
