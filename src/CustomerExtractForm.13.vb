@@ -267,7 +267,7 @@ Partial Public Class CustomerExtractForm
     End Sub
 
     Private Sub mFrmKT1003_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode < Keys.F1 OrElse e.KeyCode > Keys.F12 Then Exit Sub
+        If e.KeyCode < Keys.F1 OrElse e.KeyCode > Keys.F24 Then Exit Sub
         Dim intKey As Integer = e.KeyCode - Keys.F1 + 1
         If e.Shift AndAlso intKey = F終了 Then intKey = F担当
         e.Handled = True
