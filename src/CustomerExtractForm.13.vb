@@ -216,6 +216,8 @@ Partial Public Class CustomerExtractForm
             lblT.SetBounds(.mintPosX + C_Left_D, .mintPosY + 21, lblT.Width, lblT.Height)
             btnSel.Text = .mstrName
         End With
+        lblF.Text = vbNullString
+        lblT.Text = vbNullString
         For Each ctl As Control In New Control() {lblNm, txtF, lblKara, txtT, lblF, lblT, btnSel}
             ctl.Visible = True
         Next
