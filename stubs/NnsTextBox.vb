@@ -96,7 +96,8 @@ Namespace NnsTextBox
             Dim str As String = Me.Text.Trim()
             Dim blnOK As Boolean = True
             If NnsExitCheck AndAlso str <> "" Then
-                If fnc日付() Then
+                ' 0 and 99999999 are the open ends of a date range, as the range rows start.
+                If fnc日付() AndAlso str <> "0" AndAlso str <> "99999999" Then
                     Dim dte As DateTime
                     Dim fmt() As String = {"yyyyMMdd", "yyyy/M/d"}
                     blnOK = DateTime.TryParseExact(str, fmt, System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, dte)
