@@ -4,6 +4,15 @@ Imports System.Data.OracleClient
 
 Namespace clsMASTER
 
+    Friend Module modMaster
+        ''' <summary>The one value the command selects, as text; Nothing when there is no row or it is NULL.</summary>
+        Friend Function fnc名称_Get(ByVal cmd As OracleCommand) As String
+            Dim obj As Object = cmd.ExecuteScalar()
+            If obj Is Nothing OrElse IsDBNull(obj) Then Return Nothing
+            Return CStr(obj)
+        End Function
+    End Module
+
     ''' <summary>A master table read as columns CD and NM, keyed on CD.</summary>
     Public MustInherit Class mclsMaster
         Public mcnnMate As OracleConnection
@@ -109,9 +118,9 @@ Namespace clsSYOHN
             cmd.Parameters.AddWithValue("KAISYA", mudtSYOHN(0).mintKAISYA)
             cmd.Parameters.AddWithValue("TENPO", mudtSYOHN(0).mintTENPO)
             cmd.Parameters.AddWithValue("CD", mudtSYOHN(0).mlngCD)
-            Dim objNM As Object = cmd.ExecuteScalar()
-            If objNM Is Nothing OrElse IsDBNull(objNM) Then Return False
-            mudtSYOHN(0).mstrNM = CStr(objNM)
+            Dim strNM As String = clsMASTER.fnc名称_Get(cmd)
+            If strNM Is Nothing Then Return False
+            mudtSYOHN(0).mstrNM = strNM
             Return True
         End Function
     End Class
@@ -129,9 +138,9 @@ Namespace clsHINBAN
             Dim cmd As New OracleCommand("SELECT NM FROM HINBAN WHERE KAISYA = :KAISYA AND HINBAN = :HINBAN", mcnnMate)
             cmd.Parameters.AddWithValue("KAISYA", mintKAISYA)
             cmd.Parameters.AddWithValue("HINBAN", mstrHINBAN)
-            Dim objNM As Object = cmd.ExecuteScalar()
-            If objNM Is Nothing OrElse IsDBNull(objNM) Then Return False
-            mstrHINBAN_NM = CStr(objNM)
+            Dim strNM As String = clsMASTER.fnc名称_Get(cmd)
+            If strNM Is Nothing Then Return False
+            mstrHINBAN_NM = strNM
             Return True
         End Function
     End Class

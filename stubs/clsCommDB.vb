@@ -64,9 +64,9 @@ Namespace clsCommDB
             Dim cmd As New OracleCommand("SELECT MSG FROM MSG WHERE MSGNO = :MSGNO AND KINOU = :KINOU", mcnnMate)
             cmd.Parameters.AddWithValue("MSGNO", intMsgNo)
             cmd.Parameters.AddWithValue("KINOU", intKinou)
-            Dim objMsg As Object = cmd.ExecuteScalar()
-            If objMsg Is Nothing OrElse IsDBNull(objMsg) Then Return False
-            mstrMsg_1 = CStr(objMsg)
+            Dim strMsg As String = clsMASTER.fnc名称_Get(cmd)
+            If strMsg Is Nothing Then Return False
+            mstrMsg_1 = strMsg
             Return True
         End Function
 
