@@ -45,8 +45,11 @@ Namespace NnsTextBox
 
         Private Function fnc数値() As Boolean
             Select Case NnsMode
-                Case USE_MODE.数値, USE_MODE.NUM, USE_MODE.半角数字Only, USE_MODE.数字のみ入力可能, USE_MODE.負数不可, USE_MODE.必須入力
+                Case USE_MODE.数値, USE_MODE.NUM, USE_MODE.半角数字Only, USE_MODE.数字のみ入力可能, USE_MODE.必須入力
                     Return True
+                Case USE_MODE.負数不可
+                    ' With the alphanumeric char mode (item numbers) the text is a code, not a number.
+                    Return NnsCharMode <> CHAR_MODE.英数字
             End Select
             Return False
         End Function

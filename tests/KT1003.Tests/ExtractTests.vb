@@ -8,9 +8,9 @@ Public Class ExtractTests
            "INSERT INTO KMF (KAISYA, CD, CCD, DELDATE, TENPO, TYMD, NYUKAI, UDATE, YUKODATE) VALUES " &
            "(1, 1001, 0, 0, 1, 19800315, 20200101, 20200101, 20200101), (1, 1002, 0, 0, 2, 19800415, 20200101, 20200101, 20200101), " &
            "(1, 1003, 0, 0, 3, 19800320, 20200101, 20200101, 20200101), (1, 1004, 0, 20210101, 2, 19800310, 20200101, 20200101, 20200101)",
-           "INSERT INTO URTZM (KAISYA, URYMD, TENPO, KYAKU, BUMON, KOSU, URKEI) VALUES " &
-           "(1, 20260105, 1, 1001, 1, 1, 5000), (1, 20260210, 1, 1001, 1, 1, 3000), (1, 20260110, 2, 1002, 1, 2, 20000), " &
-           "(1, 20250101, 3, 1003, 1, 1, 50000), (1, 20260110, 2, 0, 1, 1, 1000)")
+           "INSERT INTO URTZM (KAISYA, URYMD, TENPO, KYAKU, BUMON, KOSU, URKEI, HINBAN, SYOHN) VALUES " &
+           "(1, 20260105, 1, 1001, 1, 1, 5000, 'A1', 2), (1, 20260210, 1, 1001, 1, 1, 3000, 'A1', 2), (1, 20260110, 2, 1002, 1, 2, 20000, 'B1', 5), " &
+           "(1, 20250101, 3, 1003, 1, 1, 50000, 'B1', 5), (1, 20260110, 2, 0, 1, 1, 1000, 'A1', 2)")
     End Sub
 
     Private Function fncFlagged() As String
@@ -44,6 +44,27 @@ Public Class ExtractTests
             PressKey(frm, Keys.F12)
             Assert.Equal("1001", fncFlagged())
             Assert.Equal("1", frm.lbl抽出顧客.Text)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub F12_in_sales_mode_takes_an_item_number_with_letters_and_a_single_product()
+        subData_Set()
+        Dim frm As CustomerExtractForm = OpenForm()
+        Try
+            frm.rbn売上のみ.Checked = True
+            frm.txt売上品番F.Text = "A1" : frm.txt売上品番T.Text = "A1"
+            Assert.True(frm.txt売上品番F.NnsCheck() And frm.txt売上品番T.NnsCheck())   ' a code, not a number
+            PressKey(frm, Keys.F12)
+            Assert.Equal("1001", fncFlagged())
+
+            ' the item number back at its initial range, product 2 alone
+            frm.txt売上品番F.Text = gudt項目Data(C_売上品番).mstrInitFrom : frm.txt売上品番T.Text = gudt項目Data(C_売上品番).mstrInitTo
+            frm.txt売上商品F.Text = "2"
+            PressKey(frm, Keys.F12)
+            Assert.Equal("1001", fncFlagged())
         Finally
             frm.Close()
         End Try
