@@ -1441,10 +1441,9 @@ Partial Public Class CustomerExtractForm
                         Call sub画面項目セット部門_SUb()
                     End If
 
-                ' Only the caption, the from field and the from-side note label are switched on.
-                ' The to field, the "から" label and both dropdowns are positioned, but their
-                ' visibility is left as it was. mintToTxtFlag affects only lbl売上商品T, and only when
-                ' mintNoteFlag is neither 1 nor 2.
+                ' The caption, the from field and the from-side note label are switched on; the to
+                ' field and the "から" label follow mintToTxtFlag. Both dropdowns are positioned, but
+                ' their visibility is left as it was.
                 Case 26 '売上商品
 
                     If gudt項目Data(i).mintFlag = 1 Then
@@ -1484,6 +1483,10 @@ Partial Public Class CustomerExtractForm
                         lbl売上商品.Visible = True
                         txt売上商品F.Visible = True
                         lbl売上商品F.Visible = True
+                        If gudt項目Data(i).mintToTxtFlag = 1 Then
+                            lbl売上商品から.Visible = True
+                            txt売上商品T.Visible = True
+                        End If
                         If gudt項目Data(i).mintNoteFlag <> 2 Then  'ラベルがない
                             If gudt項目Data(i).mintNoteFlag = 1 Then
                             Else

@@ -156,7 +156,7 @@ Partial Class CustomerExtractForm
         Me.txt売上金額T.BackColor = System.Drawing.SystemColors.Window
         Me.txt売上金額T.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt売上金額T.Location = New System.Drawing.Point(334, 213)
-        Me.txt売上金額T.MaxLength = 5
+        Me.txt売上金額T.MaxLength = 8
         Me.txt売上金額T.Name = "txt売上金額T"
         Me.txt売上金額T.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.文字ぜんぶ
         Me.txt売上金額T.NnsDecimal = 0
@@ -164,7 +164,7 @@ Partial Class CustomerExtractForm
         Me.txt売上金額T.NnsErrValue = False
         Me.txt売上金額T.NnsExitCheck = True
         Me.txt売上金額T.NnsFormat = ""
-        Me.txt売上金額T.NnsMaxByte = 5
+        Me.txt売上金額T.NnsMaxByte = 8
         Me.txt売上金額T.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.txt売上金額T.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt売上金額T.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.必須入力

@@ -380,6 +380,9 @@ Partial Public Class CustomerExtractForm
                     txt売上金額T.Focus()
                     gblnERR_On = True
                 End With
+            Else
+                CntFP.mcntFPstrMsg = ""
+                Call CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
             End If
         End If
 
@@ -707,7 +710,7 @@ Partial Public Class CustomerExtractForm
 
     ''' <summary>
     ''' Builds the customer query. V holds, per customer code, the highest CCD among undeleted rows
-    ''' of this company, and A keeps only rows whose CCD equals one of those values. Company and
+    ''' of this company, and A keeps only each customer's row with that CCD. Company and
     ''' store values are integers joined in through CStr, so they carry no quotes.
     ''' </summary>
     Public Function Fnc顧客_MakeSQL() As String
@@ -728,7 +731,7 @@ Partial Public Class CustomerExtractForm
         ' A null CD comes back as 0. ORDER BY 1 sorts the result by this code.
         strWkSelect = strWkSelect & "    NVL(A.CD , 0 )  AS CD "
         strWkSelect = strWkSelect & "  FROM KMF A "
-        strWkSelect = strWkSelect & " , ( SELECT MAX(NVL(W.CCD, 0)) AS WCCD FROM KMF W "
+        strWkSelect = strWkSelect & " , ( SELECT W.CD AS WCD, MAX(NVL(W.CCD, 0)) AS WCCD FROM KMF W "
         strWkSelect = strWkSelect & " WHERE W.KAISYA= " & CStr(gintIni会社)
         strWkSelect = strWkSelect & "   AND W.DELDATE =  0 "
         strWkSelect = strWkSelect & "   GROUP BY W.CD ) V "
@@ -749,7 +752,7 @@ Partial Public Class CustomerExtractForm
         If bln発行店舗AriFlg = True Then
             strWkSelect = strWkSelect & " AND A.CD = Z.ZCD "
         End If
-        strWkSelect = strWkSelect & " AND V.WCCD = A.CCD "
+        strWkSelect = strWkSelect & " AND V.WCD = A.CD AND V.WCCD = A.CCD "
         strWkSelect = strWkSelect & "ORDER BY 1 "
         Fnc顧客_MakeSQL = strWkSelect
     End Function

@@ -291,9 +291,9 @@ Partial Public Class CustomerExtractForm
         strWHERE = ""
 
         ' V holds the highest CCD (null as 0) for each CD in this company's live rows. Rows of A
-        ' are kept only when their CCD equals one of those values (see V.WCCD = A.CCD below).
+        ' are kept only when their CCD equals their own CD's value (see V.WCD = A.CD below).
         strSELECT = " SELECT NVL(A.CD , 0 ) CD FROM KMF A ,"
-        strSELECT = strSELECT & "  ( SELECT MAX(NVL(W.CCD, 0)) AS WCCD FROM KMF W "
+        strSELECT = strSELECT & "  ( SELECT W.CD AS WCD, MAX(NVL(W.CCD, 0)) AS WCCD FROM KMF W "
         strSELECT = strSELECT & " WHERE W.KAISYA= " & gintIni会社
         strSELECT = strSELECT & "   AND W.DELDATE =  0 "
         strSELECT = strSELECT & "   GROUP BY W.CD ) V , "
@@ -343,7 +343,7 @@ Partial Public Class CustomerExtractForm
         strFROM = strFROM & " WHERE A.KAISYA = " & gintIni会社
         strFROM = strFROM & "   AND A.DELDATE = 0 "
         strFROM = strFROM & "   AND A.CD  = Z.ZCD "
-        strFROM = strFROM & " AND V.WCCD = A.CCD "
+        strFROM = strFROM & " AND V.WCD = A.CD AND V.WCCD = A.CCD "
 
         ' The order matters. The Z subquery's WHERE, then GROUP BY, then HAVING must come before
         ' strFROM, because strFROM closes Z with ") Z" and opens the outer WHERE that Fnc顧客_Where

@@ -20,6 +20,7 @@ Partial Public Class CustomerExtractForm
         ' and leaves gblnChk_Cancel untouched.
         If intCNTRL = 900 Then                          'カレンダーの時
             Call subCalender_Syori()
+            frmMaster.Dispose()
             Exit Sub
         End If
 
@@ -368,6 +369,7 @@ Partial Public Class CustomerExtractForm
 
             ' The With block holds its own reference to the dialog, so clearing the variable here
             ' does not affect the lines inside the block.
+            .Dispose()
             frmMaster = Nothing
         End With
 

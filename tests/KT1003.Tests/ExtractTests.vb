@@ -2,11 +2,12 @@ Imports System.IO
 
 Public Class ExtractTests
 
-    ''' <summary>Four customers (1004 deleted) and their sales; customer 0 is a non-member sale.</summary>
+    ''' <summary>Four customers (1004 deleted; 1002's older row, CCD 0, was born in March) and their sales; customer 0 is a non-member sale.</summary>
     Private Sub subData_Set()
         Db("DELETE FROM KMF", "DELETE FROM URTZM",
            "INSERT INTO KMF (KAISYA, CD, CCD, DELDATE, TENPO, TYMD, NYUKAI, UDATE, YUKODATE) VALUES " &
-           "(1, 1001, 0, 0, 1, 19800315, 20200101, 20200101, 20200101), (1, 1002, 0, 0, 2, 19800415, 20200101, 20200101, 20200101), " &
+           "(1, 1001, 0, 0, 1, 19800315, 20200101, 20200101, 20200101), (1, 1002, 0, 0, 2, 19800315, 20200101, 20200101, 20200101), " &
+           "(1, 1002, 1, 0, 2, 19800415, 20200101, 20200101, 20200101), " &
            "(1, 1003, 0, 0, 3, 19800320, 20200101, 20200101, 20200101), (1, 1004, 0, 20210101, 2, 19800310, 20200101, 20200101, 20200101)",
            "INSERT INTO URTZM (KAISYA, URYMD, TENPO, KYAKU, BUMON, KOSU, URKEI, HINBAN, SYOHN) VALUES " &
            "(1, 20260105, 1, 1001, 1, 1, 5000, 'A1', 2), (1, 20260210, 1, 1001, 1, 1, 3000, 'A1', 2), (1, 20260110, 2, 1002, 1, 2, 20000, 'B1', 5), " &

@@ -28,6 +28,10 @@ Public Class StartTests
             Invoke(frm, "sub画面項目セット処理")
             Assert.True(frm.txt商圏F.Visible)
             Assert.False(frm.txt商圏T.Visible)
+            gudt項目Data(C_売上商品).mintToTxtFlag = 1
+            Invoke(frm, "sub画面項目セット処理")
+            frm.Tab選択.SelectedTab = frm.Tab売上選択
+            Assert.True(frm.txt売上商品T.Visible)
         Finally
             frm.Close()
         End Try
