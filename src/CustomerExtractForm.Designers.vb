@@ -1,4 +1,0 @@
-Partial Class CustomerExtractForm
-    Inherits System.Windows.Forms.Form
-
-End Class
