@@ -8,17 +8,17 @@ Partial Public Class CustomerExtractForm
 
         ' Opens the master lookup for the item at intTag and writes the chosen code and name back
         ' into the field that has focus. Tag 0 is the header key and always looks up master 14.
-        Dim intCNTRL As Integer
+        Dim intMaster As Integer
 
         ' intTag indexes the item table, so it must be a valid index there, with 0 being the
         ' header key.
-        intCNTRL = gudt項目Data(intTag).mintHome        'マスタ指定
+        intMaster = gudt項目Data(intTag).mintHome        'マスタ指定
 
         Dim frmMaster As New frmMASTER_GET.mfrmMASTER_GET        'CALL MasterGET Form Ver-2004.02.06
 
         ' This check runs before any dialog setup, so the calendar path changes no dialog settings
         ' and leaves gblnChk_Cancel untouched.
-        If intCNTRL = 900 Then                          'カレンダーの時
+        If intMaster = 900 Then                          'カレンダーの時
             Call subCalender_Syori()
             frmMaster.Dispose()
             Exit Sub
@@ -42,7 +42,7 @@ Partial Public Class CustomerExtractForm
             .mlngInCond2_To = Nothing               '検索範囲_Toコード
             '--------------------------------------------------------------------------------- CALL MasterGET Form
 
-            .mintInMaster = intCNTRL
+            .mintInMaster = intMaster
             .mintInKaisya = gintIni会社             '第三会社
 
             ' gblnChk_Cancel stays True through the dialog and is cleared only when a key code

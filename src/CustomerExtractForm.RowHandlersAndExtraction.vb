@@ -603,7 +603,7 @@ Partial Public Class CustomerExtractForm
     End Function
     '****発行店コードを名称に変換******************************************
 
-    Private Sub txt発行店舗F_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt発行店舗.DoubleClick
+    Private Sub txt発行店舗_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt発行店舗.DoubleClick
         Call subタグ処理()
     End Sub
 

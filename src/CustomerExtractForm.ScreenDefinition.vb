@@ -521,7 +521,7 @@ Partial Public Class CustomerExtractForm
     Private Sub txtポイントF_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtポイントF.LostFocus
 
 
-        Dim tWidth As Integer
+        Dim intPoint As Integer
 
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
@@ -539,10 +539,10 @@ Partial Public Class CustomerExtractForm
             End If
             ' CInt needs numeric text within Integer range, including a filled-in Long default; it
             ' rounds halves to even, so "12.5" becomes 12.
-            tWidth = CInt(txtポイントF.Text)
+            intPoint = CInt(txtポイントF.Text)
             ' Reformatting with "#0" gives plain digits with no leading zeros or separators, so
             ' "007" becomes "7".
-            txtポイントF.Text = Format(tWidth, "#0")
+            txtポイントF.Text = Format(intPoint, "#0")
 
         End If
         ' Reset on every exit, including the skipped path.

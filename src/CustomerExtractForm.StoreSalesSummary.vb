@@ -37,13 +37,13 @@ Partial Public Class CustomerExtractForm
             " WHERE KAISYA = :KAISYA AND DELDATE = 0 AND URYMD BETWEEN :YMDF AND :YMDT" & _
             " GROUP BY TENPO, FLOOR(URYMD / 100), SIGN(KYAKU)", lngTo, lngFrom)
             Do While rdr.Read()
-                Dim dec(,) As Decimal = fnc店舗集計_Get(dic店舗, CInt(rdr("TENPO")))
+                Dim dec店舗集計(,) As Decimal = fnc店舗集計_Get(dic店舗, CInt(rdr("TENPO")))
                 Dim intG As Integer = If(CInt(rdr("MEM")) > 0, 3, 6)
                 intM = fnc月番号(dtm開始, CLng(rdr("YM")))
                 For Each intK As Integer In New Integer() {0, intG}
-                    dec(intK, intM) += CDec(rdr("URKEI"))
-                    dec(intK + 1, intM) += CDec(rdr("KOSU"))
-                    dec(intK + 2, intM) += CDec(rdr(If(intG = 3, "KCNT", "RCNT")))
+                    dec店舗集計(intK, intM) += CDec(rdr("URKEI"))
+                    dec店舗集計(intK + 1, intM) += CDec(rdr("KOSU"))
+                    dec店舗集計(intK + 2, intM) += CDec(rdr(If(intG = 3, "KCNT", "RCNT")))
                 Next
             Loop
         End Using
@@ -55,19 +55,19 @@ Partial Public Class CustomerExtractForm
             " AND A.CCD = (SELECT MAX(W.CCD) FROM KMF W WHERE W.KAISYA = A.KAISYA AND W.CD = A.CD AND W.DELDATE = 0)" & _
             " GROUP BY NVL(A.TENPO, 0), FLOOR(NVL(A.NYUKAI, 0) / 100)", lng月末)
             Do While rdr.Read()
-                Dim dec(,) As Decimal = fnc店舗集計_Get(dic店舗, CInt(rdr("TENPO")))
+                Dim dec店舗集計(,) As Decimal = fnc店舗集計_Get(dic店舗, CInt(rdr("TENPO")))
                 intM = fnc月番号(dtm開始, CLng(rdr("YM")))
                 For intJ As Integer = Math.Max(intM, 0) To 11
-                    dec(9, intJ) += CDec(rdr("CNT"))
+                    dec店舗集計(9, intJ) += CDec(rdr("CNT"))
                 Next
-                If intM >= 0 Then dec(10, intM) += CDec(rdr("CNT"))
+                If intM >= 0 Then dec店舗集計(10, intM) += CDec(rdr("CNT"))
             Loop
         End Using
 
-        For Each dec As Decimal(,) In dic店舗.Values
+        For Each dec店舗集計 As Decimal(,) In dic店舗.Values
             For intK As Integer = 0 To 10
                 For intM = 0 To 11
-                    dec合計(intK, intM) += dec(intK, intM)
+                    dec合計(intK, intM) += dec店舗集計(intK, intM)
                 Next
             Next
         Next
