@@ -14,18 +14,12 @@ Partial Public Class CustomerExtractForm
         Dim i As Integer    'ループ用
 
         Dim strData As String             'CSV出力データ
-        Dim intDataMax As Integer       'データ部最大数
         Dim intRow As Integer       'データ行カウント
 
-        Dim arrWorkA() As Object             '汎用添字
-        Dim arrWorkB() As Object             '汎用添字
         Dim strBuf As String            'データ部
         Dim drData As DataRow
 
-        intDataMax = gdtbSelectKMF.Columns.Count
         intRow = 0
-        ReDim arrWorkA(0)
-        ReDim arrWorkB(0)
         'サマリー
         CntFP.mcntFPintPbar(0) = gdtbSelectKMF.Rows.Count
         CntFP.mcntFPintPbar(1) = intRow

@@ -434,7 +434,6 @@ Partial Public Class CustomerExtractForm
     Private Sub ExportCsv()
 
         Dim intCSV_WRITE_Status As Integer
-        Dim strCSV_WRITE_File_Name As String
 
         'ＣＳＶ書出処理をする？　"はい(6)"はい  "いいえ(7)"いいえ
         With gobjCommDB
@@ -466,8 +465,6 @@ Partial Public Class CustomerExtractForm
         'ＣＳＶ書出処理実行
         gobjCommDB.pfcCSV_Write_Main()
 
-        'ファイル名称を保存
-        strCSV_WRITE_File_Name = gobjCommDB.mstrCSV_Write_File_Name
         intCSV_WRITE_Status = gobjCommDB.mintCSV_Write_Status
 
         'ファイル　選択結果ならば

@@ -137,7 +137,6 @@ Partial Public Class CustomerExtractForm
         '「前項目へ」連打の為Dｏループを抜けた時
         If gblnChk_Cancel = True Or txt売上部門F.NnsErrValue = True Then
         Else
-            Dim passed As Integer
 
             With txt売上部門F
                 If .Text = vbNullString Then
@@ -148,8 +147,7 @@ Partial Public Class CustomerExtractForm
                 End If
 
                 ' Expects numeric text, which the NnsErrValue check above is relied on to ensure.
-                passed = CInt(.Text)
-                lbl売上部門F.Text = fncBUMON_Nm_Get(passed)
+                lbl売上部門F.Text = fncBUMON_Nm_Get(CInt(.Text))
             End With
 
             ' Copies both the code and its name, so the To label matches the copied code.
@@ -186,7 +184,6 @@ Partial Public Class CustomerExtractForm
                 End If
             End With
 
-            Dim passed As Integer
 
             ' The codes are compared as integers, not strings, so "9" counts as lower than "10".
             If CInt(txt売上部門F.Text) > CInt(txt売上部門T.Text) Then
@@ -203,8 +200,7 @@ Partial Public Class CustomerExtractForm
             Else
                 ' The To name is refreshed only when the range is valid. After an error the label
                 ' keeps its previous name.
-                passed = CInt(txt売上部門T.Text)
-                lbl売上部門T.Text = fncBUMON_Nm_Get(passed)
+                lbl売上部門T.Text = fncBUMON_Nm_Get(CInt(txt売上部門T.Text))
                 CntFP.mcntFPstrMsg = ""
                 Call CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 gblnERR_On = False
@@ -326,7 +322,6 @@ Partial Public Class CustomerExtractForm
         '「前項目へ」連打の為Dｏループを抜けた時
         If gblnChk_Cancel = True Or txt売上金額F.NnsErrValue = True Then
         Else
-            Dim intwork As Integer
 
             With txt売上金額F
                 If .Text = vbNullString Then
@@ -338,8 +333,7 @@ Partial Public Class CustomerExtractForm
 
                 ' The amount must fit in Integer, up to 2,147,483,647. Reformatting gives both
                 ' boxes the same "#,##0" display.
-                intwork = CInt(.Text)
-                .Text = Format(intwork, "#,##0")
+                .Text = Format(CInt(.Text), "#,##0")
             End With
         End If
 
@@ -356,7 +350,6 @@ Partial Public Class CustomerExtractForm
         '「前項目へ」連打の為Dｏループを抜けた時
         If gblnChk_Cancel = True Or txt売上金額T.NnsErrValue = True Then
         Else
-            Dim intwork As Integer
 
             With txt売上金額T
                 If .Text = vbNullString Then
@@ -365,8 +358,7 @@ Partial Public Class CustomerExtractForm
                     gblnERR_On = True
                 End If
 
-                intwork = CInt(.Text)
-                .Text = Format(intwork, "#,##0")
+                .Text = Format(CInt(.Text), "#,##0")
             End With
 
             ' The comparison uses the parsed values, so the separators do not affect the order.
@@ -615,15 +607,13 @@ Partial Public Class CustomerExtractForm
         '「前項目へ」連打の為Dｏループを抜けた時
         If gblnChk_Cancel = True Or txt発行店舗.NnsErrValue = True Then
         Else
-            Dim passed As Integer
 
             With txt発行店舗
                 If .Text = vbNullString Then
                     .Text = gudt項目Data(EM_KTDB_PARA.p発行店舗).mlngInitFrom
                     gblnERR_On = True
                 End If
-                passed = CInt(.Text)
-                lbl発行店舗名.Text = fncHTenpo_Nm_Get(passed)
+                lbl発行店舗名.Text = fncHTenpo_Nm_Get(CInt(.Text))
                 ' The check runs after the name is shown, so the warning refers to the store
                 ' already displayed.
                 Call Sub発行店舗_Check()
@@ -715,7 +705,6 @@ Partial Public Class CustomerExtractForm
     ''' </summary>
     Public Function Fnc顧客_MakeSQL() As String
         Dim strWkSelect As String = Nothing
-        Dim strSelect As String = Nothing
         Dim bln発行店舗AriFlg As Boolean = False
         Dim int発行店舗 As Integer = 0
         bln発行店舗AriFlg = False

@@ -113,8 +113,6 @@ Partial Public Class CustomerExtractForm
 
         Dim lngMkr As Integer
 
-        Dim wk As clsCommDB.mclsCommDB = gobjCommDB
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上メーカーT.NnsErrValue) Then
@@ -130,13 +128,12 @@ Partial Public Class CustomerExtractForm
             ' To, and the To name is not refreshed. Otherwise the panel is cleared and the name is
             ' looked up.
             If CInt(txt売上メーカーF.Text) > CInt(txt売上メーカーT.Text) Then
-                If wk.FncGET_MSG(16, 16) Then
-                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(16, 16) Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 Me.txt売上メーカーT.Focus()
                 gblnERR_On = True
-                wk = Nothing
             Else
                 lngMkr = CInt(txt売上メーカーT.Text)
                 lbl売上メーカーT.Text = fncMaker_Nm_Get(lngMkr)
@@ -177,12 +174,12 @@ Partial Public Class CustomerExtractForm
         ' While the list is open the combo widens to 146 px at PosX+152. On close it shrinks to a
         ' 20 px button at PosX+277, so the button ends where the wide box ended. With PosX 100,
         ' open spans 252–398 and closed spans 377–397.
-        cbo売上メーカーF.SetBounds(CInt(gudt項目Data(34).mintPosX + 152), gudt項目Data(34).mintPosY, 146, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(34).mintPosX + 152, gudt項目Data(34).mintPosY, 146, 20)
         cbo売上メーカーF.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーF_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーF.DropDownClosed
-        cbo売上メーカーF.SetBounds(CInt(gudt項目Data(34).mintPosX + 277), gudt項目Data(34).mintPosY, 20, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(34).mintPosX + 277, gudt項目Data(34).mintPosY, 20, 20)
         cbo売上メーカーF.Refresh()
         Me.txt売上メーカーT.Focus()
     End Sub
@@ -190,12 +187,12 @@ Partial Public Class CustomerExtractForm
     Private Sub cbo売上メーカーT_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDown
         ' Same widen/shrink scheme as the From combo, shifted right: open at PosX+320 (width 146),
         ' closed at PosX+445 (width 20).
-        cbo売上メーカーT.SetBounds(CInt(gudt項目Data(34).mintPosX + 320), gudt項目Data(34).mintPosY, 146, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(34).mintPosX + 320, gudt項目Data(34).mintPosY, 146, 20)
         cbo売上メーカーT.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーT_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDownClosed
-        cbo売上メーカーT.SetBounds(CInt(gudt項目Data(34).mintPosX + 445), gudt項目Data(34).mintPosY, 20, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(34).mintPosX + 445, gudt項目Data(34).mintPosY, 20, 20)
         cbo売上メーカーT.Refresh()
         Me.txt売上メーカーT.Focus()
         ' Focus goes to the To box first so that SelectNextControl moves on from it to the next
@@ -242,7 +239,6 @@ Partial Public Class CustomerExtractForm
     ''' Returns Nothing when gobjHINBAN rejects the item number for the company in gintIni会社.
     ''' </summary>
     Public Function fncHINBAN_Nm_Get(ByVal strCd As String) As String
-        Dim keyValue(0) As Object
 
         With gobjHINBAN
             .mintKAISYA = gintIni会社
@@ -258,19 +254,16 @@ Partial Public Class CustomerExtractForm
 
     Private Sub txt売上品番F_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt売上品番F.LostFocus
 
-        Dim lngHIN As String
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上品番F.NnsErrValue) Then
 
             If txt売上品番F.Text = Nothing Then
-                txt売上品番F.Text = CType(gudt項目Data(32).mstrInitFrom, String)
+                txt売上品番F.Text = gudt項目Data(32).mstrInitFrom
                 gblnERR_On = True
             End If
 
-            lngHIN = CType(txt売上品番F.Text, String)
-            lbl売上品番F.Text = fncHINBAN_Nm_Get(lngHIN)
+            lbl売上品番F.Text = fncHINBAN_Nm_Get(txt売上品番F.Text)
 
             ' Unlike maker and store, item numbers are copied to To on every focus change whenever
             ' the copy flag is on, without waiting for Enter.
@@ -289,34 +282,28 @@ Partial Public Class CustomerExtractForm
 
     Private Sub txt売上品番T_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txt売上品番T.LostFocus
 
-        Dim lngHIN As String
-
-        Dim wk As clsCommDB.mclsCommDB = gobjCommDB
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上品番T.NnsErrValue) Then
 
             If txt売上品番T.Text = Nothing Then
-                txt売上品番T.Text = CType(gudt項目Data(32).mstrInitTo, String)
+                txt売上品番T.Text = gudt項目Data(32).mstrInitTo
                 txt売上品番T.Focus()
                 gblnERR_On = True
             End If
 
             ' Item numbers are compared as text, character by character, not as numbers, so "9"
             ' counts as greater than "10" and raises the order error.
-            If CType(txt売上品番F.Text, String) > CType(txt売上品番T.Text, String) Then
-                If wk.FncGET_MSG(16, 16) Then
-                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
+            If txt売上品番F.Text > txt売上品番T.Text Then
+                If gobjCommDB.FncGET_MSG(16, 16) Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 Me.txt売上品番T.Focus()
                 gblnERR_On = True
-                wk = Nothing
             Else
 
-                lngHIN = CType(txt売上品番T.Text, String)
-                lbl売上品番T.Text = fncHINBAN_Nm_Get(lngHIN)
+                lbl売上品番T.Text = fncHINBAN_Nm_Get(txt売上品番T.Text)
                 CntFP.mcntFPstrMsg = ""
                 CntFP.cntsubFP_Disp(5)
                 gblnERR_On = False
@@ -419,8 +406,6 @@ Partial Public Class CustomerExtractForm
 
         Dim lngKaisu As Integer
 
-        Dim wk As clsCommDB.mclsCommDB = gobjCommDB
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上回数T.NnsErrValue) Then
@@ -437,13 +422,12 @@ Partial Public Class CustomerExtractForm
             ' On a wrong order the error message is raised, but the box is still reformatted and
             ' nothing is cleared when the order is right.
             If CInt(txt売上回数F.Text) > CInt(txt売上回数T.Text) Then
-                If wk.FncGET_MSG(16, 16) Then
-                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(16, 16) Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 Me.txt売上回数T.Focus()
                 gblnERR_On = True
-                wk = Nothing
             End If
         End If
 
@@ -485,8 +469,6 @@ Partial Public Class CustomerExtractForm
 
         Dim lngZoku As Integer
 
-        Dim wk As clsCommDB.mclsCommDB = gobjCommDB
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上属性T.NnsErrValue) Then
@@ -504,13 +486,12 @@ Partial Public Class CustomerExtractForm
 
             ' Attributes have no name label, so only the order is checked.
             If CInt(txt売上属性F.Text) > CInt(txt売上属性T.Text) Then
-                If wk.FncGET_MSG(16, 16) Then
-                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(16, 16) Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 Me.txt売上属性T.Focus()
                 gblnERR_On = True
-                wk = Nothing
             End If
         End If
         gblnChk_Cancel = txt売上属性T.NnsErrValue
@@ -563,8 +544,6 @@ Partial Public Class CustomerExtractForm
 
         Dim lngTenpo As Integer
 
-        Dim wk As clsCommDB.mclsCommDB = gobjCommDB
-
         gblnERR_On = False
         gconCONTROL = Me.ActiveControl
         If Not (gblnChk_Cancel Or txt売上店舗T.NnsErrValue) Then
@@ -576,13 +555,12 @@ Partial Public Class CustomerExtractForm
             End If
 
             If CInt(txt売上店舗F.Text) > CInt(txt売上店舗T.Text) Then
-                If wk.FncGET_MSG(16, 16) Then
-                    CntFP.mcntFPstrMsg = wk.mstrMsg_1
+                If gobjCommDB.FncGET_MSG(16, 16) Then
+                    CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
                 CntFP.cntsubFP_Disp(5)
                 Me.txt売上店舗T.Focus()
                 gblnERR_On = True
-                wk = Nothing
             Else
                 lngTenpo = CInt(txt売上店舗T.Text)
                 lbl売上店舗T.Text = fncTenpo_Nm_Get(lngTenpo)
@@ -612,23 +590,23 @@ Partial Public Class CustomerExtractForm
     End Sub
 
     Private Sub cbo売上店舗F_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDown
-        cbo売上店舗F.SetBounds(CInt(gudt項目Data(24).mintPosX + 152), gudt項目Data(24).mintPosY, 146, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(24).mintPosX + 152, gudt項目Data(24).mintPosY, 146, 20)
         cbo売上店舗F.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗F_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDownClosed
-        cbo売上店舗F.SetBounds(CInt(gudt項目Data(24).mintPosX + 277), gudt項目Data(24).mintPosY, 20, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(24).mintPosX + 277, gudt項目Data(24).mintPosY, 20, 20)
         cbo売上店舗F.Refresh()
         Me.txt売上店舗T.Focus()
     End Sub
 
     Private Sub cbo売上店舗T_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDown
-        cbo売上店舗T.SetBounds(CInt(gudt項目Data(24).mintPosX + 320), gudt項目Data(24).mintPosY, 146, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(24).mintPosX + 320, gudt項目Data(24).mintPosY, 146, 20)
         cbo売上店舗T.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗T_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDownClosed
-        cbo売上店舗T.SetBounds(CInt(gudt項目Data(24).mintPosX + 445), gudt項目Data(24).mintPosY, 20, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(24).mintPosX + 445, gudt項目Data(24).mintPosY, 20, 20)
         cbo売上店舗T.Refresh()
         Me.txt売上店舗T.Focus()
         SelectNextControl(Me.ActiveControl, True, True, True, True)

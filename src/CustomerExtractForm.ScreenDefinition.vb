@@ -484,7 +484,7 @@ Partial Public Class CustomerExtractForm
         ' needs at least 19 elements (indexes 0 to 18) or an IndexOutOfRangeException is thrown.
         ' Every CInt/CLng field must hold numeric text within range.
         With gudt項目Data(intI)
-            .mstrName = CStr(strData(1))
+            .mstrName = strData(1)
             .mintFlag = CInt(strData(2))
             .mintKey = CInt(strData(3))
             .mintPosX = CInt(strData(4))
@@ -494,11 +494,11 @@ Partial Public Class CustomerExtractForm
             .mintHome = CInt(strData(8))
             .mintOrder = CInt(strData(9))
             .mintNoteFlag = CInt(strData(10))
-            .mstrNoteContents = CStr(strData(11))
+            .mstrNoteContents = strData(11)
             .mintToTxtFlag = CInt(strData(12))
             If intI = iCst_項目名.売上品番 Then
-                .mstrInitFrom = CStr(strData(13))
-                .mstrInitTo = CStr(strData(14))
+                .mstrInitFrom = strData(13)
+                .mstrInitTo = strData(14)
             Else
                 ' Only 売上品番 keeps its initial From/To as text; every other item converts them with
                 ' CLng, so a non-numeric or out-of-Long-range value there throws
@@ -508,8 +508,8 @@ Partial Public Class CustomerExtractForm
             End If
             .mintNnsMaxByte = CInt(strData(15))
             .mintCopyFlag = CInt(strData(16))
-            .mstrMemo1 = CStr(strData(17))
-            .mstrMemo2 = CStr(strData(18))
+            .mstrMemo1 = strData(17)
+            .mstrMemo2 = strData(18)
         End With
     End Sub
 #End Region
