@@ -29,7 +29,7 @@ Partial Public Class CustomerExtractForm
         ' Slot 0 of gudt項目Data is not a criterion row; it only supplies the header title, which is
         ' why the loop below starts at 1. RTrim removes trailing spaces only, so leading spaces in
         ' mstrMemo1 stay in the title.
-        gHeaderTitle = RTrim(gudt項目Data(0).mstrMemo1)
+        gHeaderTitle = RTrim(gudt項目Data(C_タイトル).mstrMemo1)
 
         '------------------------------------------------------------------
         '画面項目をセット
@@ -46,7 +46,7 @@ Partial Public Class CustomerExtractForm
             ' change anything. Case 29 sits between 13 and 14, and 30 and 35 to 37 sit before 28.
             ' Any slot number without a Case block falls to Case Else and is left untouched.
             Select Case i
-                Case 1
+                Case C_郵便番号
                     ' mintFlag 1 is the only value that lays out this row. Zero or any other
                     ' number leaves every control of the row in its previous state.
                     If gudt項目Data(i).mintFlag = 1 Then
@@ -145,7 +145,7 @@ Partial Public Class CustomerExtractForm
                 ' Full pattern with dropdowns and note labels. The from side, including cbo加入店舗F
                 ' and the from-side note, is always shown. The four to-side controls follow
                 ' mintToTxtFlag alone; mintNoteFlag is not read for this row.
-                Case 2 '加入コード
+                Case C_加入店舗 '加入コード
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -200,7 +200,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Same layout rules as 加入コード: the from side is always on and the to side follows
                 ' mintToTxtFlag alone. Note flags are not consulted.
-                Case 3 '担当者
+                Case C_担当者
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -254,7 +254,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Same layout rules as 加入コード and 担当者, with dropdowns and note labels but no
                 ' note-flag handling.
-                Case 4 '地区
+                Case C_地区
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -307,7 +307,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Text-only range row: no dropdowns, and its note labels are never positioned
                 ' here.
-                Case 5 'ランク
+                Case C_ランク
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -356,7 +356,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Text-only range row with no dropdowns and no note labels. mintNoteFlag is not
                 ' read.
-                Case 6 '商圏
+                Case C_商圏
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -391,7 +391,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 7 '抽出リスト
+                Case C_抽出リスト
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -426,7 +426,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 8 '誕生月
+                Case C_誕生月
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -462,7 +462,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Text range row with a single note label under the from field. That label, unlike
                 ' the F/T pair, can show configured text.
-                Case 9 '性別
+                Case C_性別
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -510,7 +510,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same layout as 性別: a text range plus one configurable note under the from field.
-                Case 10 '結婚
+                Case C_結婚
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -558,7 +558,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row. Its visibility depends on mintToTxtFlag alone.
-                Case 11 '職業
+                Case C_職業
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -601,7 +601,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Same layout as 性別 and 結婚: a text range plus one configurable note under the from
                 ' field.
-                Case 12 'DM発行
+                Case C_DM発行
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -649,7 +649,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Date range row with a dropdown beside each field but no note labels.
-                Case 13 '入会日付
+                Case C_入会日付
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -693,7 +693,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Case 29 is laid out with the date rows. It is reached only when lngWk is at
                 ' least 29.
-                Case 29 '有効日付
+                Case C_有効日付
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -735,7 +735,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Date-style range row with dropdowns and no note labels.
-                Case 14 '集計期間
+                Case C_集計期間
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -776,7 +776,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Date range row with dropdowns and no note labels.
-                Case 15 '最終来店日
+                Case C_最終来店日
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -817,7 +817,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 16 '期間買上額
+                Case C_期間買上額
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -855,7 +855,7 @@ Partial Public Class CustomerExtractForm
                 ' Full pattern with dropdowns and note labels, shared by 自由区分1 to 6. The from-side
                 ' note is always shown. The to-side note needs mintToTxtFlag 1 and a mintNoteFlag
                 ' other than 1 or 2.
-                Case 17 '自由区分1
+                Case C_自由区分1
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -923,7 +923,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same rules as 自由区分1.
-                Case 18 '自由区分2
+                Case C_自由区分2
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -985,7 +985,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same rules as 自由区分1.
-                Case 19 '自由区分3
+                Case C_自由区分3
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1050,7 +1050,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same rules as 自由区分1.
-                Case 20 '自由区分4
+                Case C_自由区分4
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1116,7 +1116,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same rules as 自由区分1.
-                Case 21 '自由区分5
+                Case C_自由区分5
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1181,7 +1181,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Same rules as 自由区分1.
-                Case 22 '自由区分6
+                Case C_自由区分6
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1247,7 +1247,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Date range row with dropdowns and no note labels. The row's visibility depends
                 ' only on mintToTxtFlag.
-                Case 23 '売上日付
+                Case C_売上日付
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1295,7 +1295,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Flag 1 builds the standard row with dropdowns and note labels and hides the
                 ' lookup button. Flags 10 and 11 are handled after this block.
-                Case 24 '売上店舗
+                Case C_売上店舗
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1373,7 +1373,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Same two paths as 売上店舗: flag 1 gives the standard row with the button hidden,
                 ' and flags 10 or 11 call a separate routine.
-                Case 25 '売上部門
+                Case C_売上部門
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1444,7 +1444,7 @@ Partial Public Class CustomerExtractForm
                 ' The caption, the from field and the from-side note label are switched on; the to
                 ' field and the "から" label follow mintToTxtFlag. Both dropdowns are positioned, but
                 ' their visibility is left as it was.
-                Case 26 '売上商品
+                Case C_売上商品
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1499,7 +1499,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 27 '売上金額
+                Case C_売上金額
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1540,7 +1540,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 30 '売上回数
+                Case C_売上回数
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1572,7 +1572,7 @@ Partial Public Class CustomerExtractForm
                         End If
                     End If
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 35 '売上PS
+                Case C_売上PS
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1604,7 +1604,7 @@ Partial Public Class CustomerExtractForm
                         End If
                     End If
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 36 '売上属性
+                Case C_売上属性
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1638,7 +1638,7 @@ Partial Public Class CustomerExtractForm
                     End If
                 ' Full pattern like 自由区分: dropdowns and note labels, with the to-side note gated
                 ' by both flags.
-                Case 37 '売上ゾーン
+                Case C_売上ゾーン
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1695,7 +1695,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row. Its visibility depends on mintToTxtFlag alone.
-                Case 28 'ポイント
+                Case C_ポイント
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1737,7 +1737,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Text-only range row with no dropdowns and no note labels.
-                Case 31 '顧客
+                Case C_顧客番号 '顧客
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1774,7 +1774,7 @@ Partial Public Class CustomerExtractForm
                     End If
 
                 ' Range row with note labels but no dropdowns. The from-side note is always shown.
-                Case 32 '売上品番
+                Case C_売上品番
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1832,7 +1832,7 @@ Partial Public Class CustomerExtractForm
                 ' 発行店舗 is a single value, not a from/to range, so only the odd tab slot 2n-1 is
                 ' used and the even slot 2n stays free. lbl発行店舗名 takes the X+297 position that the
                 ' other rows give to their "から" label. It is cleared so it starts blank.
-                Case 33 '発行店舗
+                Case C_発行店舗
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1864,7 +1864,7 @@ Partial Public Class CustomerExtractForm
 
                 ' Same two paths as 売上店舗 and 売上部門: flag 1 gives the standard row with the button
                 ' hidden, and flags 10 or 11 call a separate routine.
-                Case 34 '売上メーカー
+                Case C_売上メーカー
 
                     If gudt項目Data(i).mintFlag = 1 Then
 
@@ -1937,7 +1937,7 @@ Partial Public Class CustomerExtractForm
 
         Next i
 
-        j = 1
+        j = C_チェック1
         'チェックボックス項目セット
 
         If gudtチェックボックス項目Data(j).mintFlag = 1 Then
@@ -1967,7 +1967,7 @@ Partial Public Class CustomerExtractForm
             End If
 
         End If
-        j = 2
+        j = C_チェック2
         'チェックボックスグループ内のチェックボックス
 
         If gudtチェックボックス項目Data(j).mintFlag = 1 Then
@@ -1999,7 +1999,7 @@ Partial Public Class CustomerExtractForm
 
         ' Slot 1 of gudtラジオボックス項目Data describes the visible target-range group box and its three
         ' radio buttons.
-        j = 1
+        j = C_ラジオ1
         'ラジオボタン項目のグループボックスセット
 
 
@@ -2059,7 +2059,7 @@ Partial Public Class CustomerExtractForm
         ' 20, Top 300, Width 400 and Height 60.
         Me.gbx対象範囲.SetBounds(gudtラジオボックス項目Data(j).mintLocationX, gudtラジオボックス項目Data(j).mintLocationY, gudtラジオボックス項目Data(j).mintSizeWidth, gudtラジオボックス項目Data(j).mintSizeHeight)
 
-        j = 2
+        j = C_ラジオ2
         'ラジオボタン項目の表示/非表示
 
         If gudtラジオボックス項目Data(j).mintFlag = 1 Then
@@ -2086,7 +2086,7 @@ Partial Public Class CustomerExtractForm
         End If
 
         If gudtラジオボックス項目Data.Length = 4 Then
-            j = 3
+            j = C_ラジオ3
             If gudtラジオボックス項目Data(j).mintFlag = 1 Then
 
 

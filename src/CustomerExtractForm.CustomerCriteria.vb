@@ -15,10 +15,10 @@ Partial Public Class CustomerExtractForm
     Private Sub sub抽出条件_顧客_Set()
 
         '値型テキストの場合
-        If gudt項目Data(1).mintFlag = 1 Then
+        If gudt項目Data(C_郵便番号).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(1).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_郵便番号).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.郵便番号.FromData = CLng(Replace(Me.txt郵便番号F.Text, "-", ""))
@@ -39,10 +39,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(2).mintFlag = 1 Then
+        If gudt項目Data(C_加入店舗).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(2).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_加入店舗).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.加入店舗.FromData = CLng(Me.txt加入店舗F.Text)
@@ -63,10 +63,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(3).mintFlag = 1 Then
+        If gudt項目Data(C_担当者).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(3).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_担当者).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.担当者.FromData = CLng(Me.txt担当者F.Text)
@@ -87,10 +87,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_地区).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(4).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_地区).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.地区.FromData = CLng(Me.txt地区F.Text)
@@ -111,10 +111,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_ランク).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(5).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_ランク).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.ランク.FromData = CLng(Me.txtランクF.Text)
@@ -135,10 +135,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_商圏).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(6).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_商圏).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.商圏.FromData = CLng(Me.txt商圏F.Text)
@@ -159,10 +159,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_抽出リスト).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(7).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_抽出リスト).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.抽出リスト.FromData = CLng(Me.txt抽出リストF.Text)
@@ -183,10 +183,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_誕生月).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(8).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_誕生月).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.誕生月.FromData = CLng(Me.txt誕生月F.Text)
@@ -207,10 +207,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(9).mintFlag = 1 Then
+        If gudt項目Data(C_性別).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(9).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_性別).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.性別.FromData = CLng(Me.txt性別F.Text)
@@ -231,10 +231,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_結婚).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(10).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_結婚).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.結婚.FromData = CLng(Me.txt結婚F.Text)
@@ -255,10 +255,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_職業).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(11).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_職業).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.職業.FromData = CLng(Me.txt職業F.Text)
@@ -279,10 +279,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(12).mintFlag = 1 Then
+        If gudt項目Data(C_DM発行).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(12).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_DM発行).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.DM発行.FromData = CLng(Me.txtDM発行F.Text)
@@ -303,10 +303,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '日付型テキストの場合
-        If gudt項目Data(13).mintFlag = 1 Then
+        If gudt項目Data(C_入会日付).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(13).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_入会日付).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.入会日付.FromData = CLng(Replace(Me.txt入会日付F.Text, "/", ""))
@@ -327,10 +327,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '日付型テキストの場合
-        If gudt項目Data(14).mintFlag = 1 Then
+        If gudt項目Data(C_集計期間).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(14).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_集計期間).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.集計期間.FromData = CLng(Replace(Me.txt集計期間F.Text, "/", ""))
@@ -351,10 +351,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '日付型テキストの場合
-        If gudt項目Data(15).mintFlag = 1 Then
+        If gudt項目Data(C_最終来店日).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(15).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_最終来店日).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.最終来店日.FromData = CLng(Replace(Me.txt最終来店日F.Text, "/", ""))
@@ -375,10 +375,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(16).mintFlag = 1 Then
+        If gudt項目Data(C_期間買上額).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(16).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_期間買上額).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.期間買上額.FromData = CLng(Me.txt期間買上額F.Text)
@@ -399,10 +399,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(17).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分1).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(17).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分1).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分1.FromData = CLng(Me.txt自由区分1F.Text)
@@ -423,10 +423,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(18).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分2).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(18).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分2).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分2.FromData = CLng(Me.txt自由区分2F.Text)
@@ -447,10 +447,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(19).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分3).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(19).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分3).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分3.FromData = CLng(Me.txt自由区分3F.Text)
@@ -471,10 +471,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(20).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分4).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(20).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分4).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分4.FromData = CLng(Me.txt自由区分4F.Text)
@@ -495,10 +495,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(21).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分5).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(21).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分5).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分5.FromData = CLng(Me.txt自由区分5F.Text)
@@ -519,10 +519,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(22).mintFlag = 1 Then
+        If gudt項目Data(C_自由区分6).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(22).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_自由区分6).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.自由区分6.FromData = CLng(Me.txt自由区分6F.Text)
@@ -543,10 +543,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(28).mintFlag = 1 Then
+        If gudt項目Data(C_ポイント).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(28).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_ポイント).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.ポイント.FromData = CLng(Me.txtポイントF.Text)
@@ -567,10 +567,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '日付型テキストの場合
-        If gudt項目Data(29).mintFlag = 1 Then
+        If gudt項目Data(C_有効日付).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(29).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_有効日付).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.有効日付.FromData = CLng(Replace(Me.txt有効日付F.Text, "/", ""))
@@ -591,10 +591,10 @@ Partial Public Class CustomerExtractForm
         End If
 
         '値型テキストの場合
-        If gudt項目Data(31).mintFlag = 1 Then
+        If gudt項目Data(C_顧客番号).mintFlag = 1 Then
 
             '単一の場合
-            If gudt項目Data(31).mintToTxtFlag = 1 Then
+            If gudt項目Data(C_顧客番号).mintToTxtFlag = 1 Then
 
                 'Fromに算出値セット
                 mudt抽出条件.顧客番号.FromData = CLng(Me.txt顧客F.Text)

@@ -373,7 +373,7 @@ Partial Public Class CustomerExtractForm
             ' error. gblnChk_Cancel is then reset from this box's error state, so later checks
             ' skip while it stays in error.
             If (Me.txt顧客F.Text) = Nothing Then
-                Me.txt顧客F.Text = Format(gudt項目Data(31).mlngInitFrom, "#0")
+                Me.txt顧客F.Text = Format(gudt項目Data(C_顧客番号).mlngInitFrom, "#0")
                 gblnERR_On = True
             End If
             lngFromValue = CLng(Me.txt顧客F.Text)
@@ -403,7 +403,7 @@ Partial Public Class CustomerExtractForm
         Else
             '値なしならば自動セット
             If (Me.txt顧客T.Text) = Nothing Then
-                Me.txt顧客T.Text = Format(gudt項目Data(31).mlngInitTo, "#0")
+                Me.txt顧客T.Text = Format(gudt項目Data(C_顧客番号).mlngInitTo, "#0")
                 Me.txt顧客T.Focus()
                 gblnERR_On = True
             End If

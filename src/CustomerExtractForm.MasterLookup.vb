@@ -82,7 +82,7 @@ Partial Public Class CustomerExtractForm
 
                     Case "txt地区F", "txt地区T"
                         ' Some cases also set a sub master number along with the range.
-                        .mintInMasterSub = 90
+                        .mintInMasterSub = C_SUB_地区
                         .mstrInCond1_Name = "地区:"         '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 99999             '検索範囲_Toコード
@@ -109,7 +109,7 @@ Partial Public Class CustomerExtractForm
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分1F", "txt自由区分1T"
-                        .mintInMasterSub = 91
+                        .mintInMasterSub = C_SUB_自由区分1
                         ' The six free categories use their configured names at indexes 0 to 5 and
                         ' sub masters 91 to 96, one for each category.
                         .mstrInCond1_Name = gstrFreeCodeName(0) & ":"   '検索範囲_項目名
@@ -117,37 +117,37 @@ Partial Public Class CustomerExtractForm
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分2F", "txt自由区分2T"
-                        .mintInMasterSub = 92
+                        .mintInMasterSub = C_SUB_自由区分2
                         .mstrInCond1_Name = gstrFreeCodeName(1) & ":"   '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分3F", "txt自由区分3T"
-                        .mintInMasterSub = 93
+                        .mintInMasterSub = C_SUB_自由区分3
                         .mstrInCond1_Name = gstrFreeCodeName(2) & ":"   '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分4F", "txt自由区分4T"
-                        .mintInMasterSub = 94
+                        .mintInMasterSub = C_SUB_自由区分4
                         .mstrInCond1_Name = gstrFreeCodeName(3) & ":"   '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分5F", "txt自由区分5T"
-                        .mintInMasterSub = 95
+                        .mintInMasterSub = C_SUB_自由区分5
                         .mstrInCond1_Name = gstrFreeCodeName(4) & ":"   '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt自由区分6F", "txt自由区分6T"
-                        .mintInMasterSub = 96
+                        .mintInMasterSub = C_SUB_自由区分6
                         .mstrInCond1_Name = gstrFreeCodeName(5) & ":"   '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 9999              '検索範囲_Toコード
 
                     Case "txt売上ゾーンF", "txt売上ゾーンT"
-                        .mintInMasterSub = 13
+                        .mintInMasterSub = C_SUB_ゾーン
                         .mstrInCond1_Name = "ゾーン:"       '検索範囲_項目名
                         .mlngInCond1_From = 0               '検索範囲_Fromコード
                         .mlngInCond1_To = 999               '検索範囲_Toコード

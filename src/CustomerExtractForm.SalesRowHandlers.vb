@@ -20,7 +20,7 @@ Partial Public Class CustomerExtractForm
 
         ' Zone uses settings entry 37. With its copy flag set, picking a From zone also fills To
         ' with the same code and name.
-        If gudt項目Data(37).mintCopyFlag = 1 Then
+        If gudt項目Data(C_売上ゾーン).mintCopyFlag = 1 Then
             txt売上ゾーンT.Text = txt売上ゾーンF.Text
             lbl売上ゾーンT.Text = lbl売上ゾーンF.Text
         End If
@@ -52,7 +52,7 @@ Partial Public Class CustomerExtractForm
         Dim keyValue(0) As Object
         Dim dr As System.Data.DataRow
 
-        If gudt項目Data(34).mintFlag <> 1 Then Exit Function
+        If gudt項目Data(C_売上メーカー).mintFlag <> 1 Then Exit Function
 
         keyValue(0) = intCd
 
@@ -84,7 +84,7 @@ Partial Public Class CustomerExtractForm
             ' An empty box is filled with the configured start value. gblnERR_On is raised so
             ' callers can tell a value was substituted.
             If txt売上メーカーF.Text = Nothing Then
-                txt売上メーカーF.Text = CType(gudt項目Data(34).mlngInitFrom, String)
+                txt売上メーカーF.Text = CType(gudt項目Data(C_売上メーカー).mlngInitFrom, String)
                 gblnERR_On = True
             End If
 
@@ -119,7 +119,7 @@ Partial Public Class CustomerExtractForm
 
             ' An empty To box gets the configured end value and keeps focus.
             If txt売上メーカーT.Text = Nothing Then
-                txt売上メーカーT.Text = CType(gudt項目Data(34).mlngInitTo, String)
+                txt売上メーカーT.Text = CType(gudt項目Data(C_売上メーカー).mlngInitTo, String)
                 txt売上メーカーT.Focus()
                 gblnERR_On = True
             End If
@@ -153,7 +153,7 @@ Partial Public Class CustomerExtractForm
     ''' </summary>
     Private Sub txt売上メーカーF_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt売上メーカーF.KeyDown
 
-        If gudt項目Data(34).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_売上メーカー).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode <> Keys.Return Then Exit Sub
         If Me.txt売上メーカーF.Text = Nothing Then Exit Sub
         If Val(txt売上メーカーF.Text) = 0 Then Exit Sub
@@ -165,7 +165,7 @@ Partial Public Class CustomerExtractForm
     ''' The label opens the tag handling only when entry 34 does not use direct To entry.
     ''' </summary>
     Private Sub lbl売上メーカー_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl売上メーカー.MouseClick
-        If gudt項目Data(34).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_売上メーカー).mintToTxtFlag <> 1 Then
             subタグ処理()
         End If
     End Sub
@@ -174,12 +174,12 @@ Partial Public Class CustomerExtractForm
         ' While the list is open the combo widens to 146 px at PosX+152. On close it shrinks to a
         ' 20 px button at PosX+277, so the button ends where the wide box ended. With PosX 100,
         ' open spans 252–398 and closed spans 377–397.
-        cbo売上メーカーF.SetBounds(gudt項目Data(34).mintPosX + 152, gudt項目Data(34).mintPosY, 146, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 152, gudt項目Data(C_売上メーカー).mintPosY, 146, 20)
         cbo売上メーカーF.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーF_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーF.DropDownClosed
-        cbo売上メーカーF.SetBounds(gudt項目Data(34).mintPosX + 277, gudt項目Data(34).mintPosY, 20, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 277, gudt項目Data(C_売上メーカー).mintPosY, 20, 20)
         cbo売上メーカーF.Refresh()
         Me.txt売上メーカーT.Focus()
     End Sub
@@ -187,12 +187,12 @@ Partial Public Class CustomerExtractForm
     Private Sub cbo売上メーカーT_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDown
         ' Same widen/shrink scheme as the From combo, shifted right: open at PosX+320 (width 146),
         ' closed at PosX+445 (width 20).
-        cbo売上メーカーT.SetBounds(gudt項目Data(34).mintPosX + 320, gudt項目Data(34).mintPosY, 146, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 320, gudt項目Data(C_売上メーカー).mintPosY, 146, 20)
         cbo売上メーカーT.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーT_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDownClosed
-        cbo売上メーカーT.SetBounds(gudt項目Data(34).mintPosX + 445, gudt項目Data(34).mintPosY, 20, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 445, gudt項目Data(C_売上メーカー).mintPosY, 20, 20)
         cbo売上メーカーT.Refresh()
         Me.txt売上メーカーT.Focus()
         ' Focus goes to the To box first so that SelectNextControl moves on from it to the next
@@ -209,7 +209,7 @@ Partial Public Class CustomerExtractForm
         lbl売上メーカーF.Text = fncMaker_Nm_Get(CInt(dr("CD")))
 
 
-        If gudt項目Data(34).mintCopyFlag = 1 Then
+        If gudt項目Data(C_売上メーカー).mintCopyFlag = 1 Then
             txt売上メーカーT.Text = txt売上メーカーF.Text
             lbl売上メーカーT.Text = lbl売上メーカーF.Text
         End If
@@ -259,7 +259,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上品番F.NnsErrValue) Then
 
             If txt売上品番F.Text = Nothing Then
-                txt売上品番F.Text = gudt項目Data(32).mstrInitFrom
+                txt売上品番F.Text = gudt項目Data(C_売上品番).mstrInitFrom
                 gblnERR_On = True
             End If
 
@@ -267,7 +267,7 @@ Partial Public Class CustomerExtractForm
 
             ' Unlike maker and store, item numbers are copied to To on every focus change whenever
             ' the copy flag is on, without waiting for Enter.
-            If gudt項目Data(32).mintCopyFlag = 1 Then
+            If gudt項目Data(C_売上品番).mintCopyFlag = 1 Then
                 txt売上品番T.Text = txt売上品番F.Text
                 lbl売上品番T.Text = lbl売上品番F.Text
             End If
@@ -287,7 +287,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上品番T.NnsErrValue) Then
 
             If txt売上品番T.Text = Nothing Then
-                txt売上品番T.Text = gudt項目Data(32).mstrInitTo
+                txt売上品番T.Text = gudt項目Data(C_売上品番).mstrInitTo
                 txt売上品番T.Focus()
                 gblnERR_On = True
             End If
@@ -315,7 +315,7 @@ Partial Public Class CustomerExtractForm
 
     Private Sub txt売上品番F_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt売上品番F.KeyDown
 
-        If gudt項目Data(32).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_売上品番).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode <> Keys.Return Then Exit Sub
         If Me.txt売上品番F.Text = Nothing Then Exit Sub
         If Val(txt売上品番F.Text) = 0 Then Exit Sub
@@ -358,7 +358,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上商品F.NnsErrValue) Then
 
             If txt売上商品F.Text = Nothing Then
-                txt売上商品F.Text = CType(gudt項目Data(26).mlngInitFrom, String)
+                txt売上商品F.Text = CType(gudt項目Data(C_売上商品).mlngInitFrom, String)
                 gblnERR_On = True
             End If
 
@@ -388,7 +388,7 @@ Partial Public Class CustomerExtractForm
             If txt売上回数F.Text = Nothing Then
                 ' Counts are shown with thousands separators: 1234 shows as "1,234". The order
                 ' check further on reads this formatted text.
-                txt売上回数F.Text = Format(gudt項目Data(30).mlngInitFrom, "#,##0")
+                txt売上回数F.Text = Format(gudt項目Data(C_売上回数).mlngInitFrom, "#,##0")
                 gblnERR_On = True
             End If
 
@@ -411,7 +411,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上回数T.NnsErrValue) Then
 
             If txt売上回数T.Text = Nothing Then
-                txt売上回数T.Text = Format(gudt項目Data(30).mlngInitTo, "#,##0")
+                txt売上回数T.Text = Format(gudt項目Data(C_売上回数).mlngInitTo, "#,##0")
                 txt売上回数T.Focus()
                 gblnERR_On = True
             End If
@@ -450,7 +450,7 @@ Partial Public Class CustomerExtractForm
             If txt売上属性F.Text = Nothing Then
                 ' Format "0" writes the attribute as a plain integer with no separators: 3 gives
                 ' "3".
-                txt売上属性F.Text = Format(gudt項目Data(36).mlngInitFrom, "0")
+                txt売上属性F.Text = Format(gudt項目Data(C_売上属性).mlngInitFrom, "0")
                 gblnERR_On = True
             End If
 
@@ -474,7 +474,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上属性T.NnsErrValue) Then
 
             If txt売上属性T.Text = Nothing Then
-                txt売上属性T.Text = Format(gudt項目Data(36).mlngInitTo, "0")
+                txt売上属性T.Text = Format(gudt項目Data(C_売上属性).mlngInitTo, "0")
                 txt売上属性T.Focus()
                 gblnERR_On = True
             End If
@@ -519,7 +519,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上店舗F.NnsErrValue) Then
 
             If txt売上店舗F.Text = Nothing Then
-                txt売上店舗F.Text = CType(gudt項目Data(24).mlngInitFrom, String)
+                txt売上店舗F.Text = CType(gudt項目Data(C_売上店舗).mlngInitFrom, String)
                 gblnERR_On = True
             End If
 
@@ -549,7 +549,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上店舗T.NnsErrValue) Then
 
             If txt売上店舗T.Text = Nothing Then
-                txt売上店舗T.Text = CType(gudt項目Data(24).mlngInitTo, String)
+                txt売上店舗T.Text = CType(gudt項目Data(C_売上店舗).mlngInitTo, String)
                 txt売上店舗T.Focus()
                 gblnERR_On = True
             End If
@@ -575,7 +575,7 @@ Partial Public Class CustomerExtractForm
 
     Private Sub txt売上店舗F_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txt売上店舗F.KeyDown
 
-        If gudt項目Data(24).mintCopyFlag <> 1 Then Exit Sub
+        If gudt項目Data(C_売上店舗).mintCopyFlag <> 1 Then Exit Sub
         If e.KeyCode <> Keys.Return Then Exit Sub
         If Me.txt売上店舗F.Text = Nothing Then Exit Sub
         If Val(txt売上店舗F.Text) = 0 Then Exit Sub
@@ -584,29 +584,29 @@ Partial Public Class CustomerExtractForm
     End Sub
 
     Private Sub lbl売上店舗_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles lbl売上店舗.MouseClick
-        If gudt項目Data(24).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_売上店舗).mintToTxtFlag <> 1 Then
             subタグ処理()
         End If
     End Sub
 
     Private Sub cbo売上店舗F_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDown
-        cbo売上店舗F.SetBounds(gudt項目Data(24).mintPosX + 152, gudt項目Data(24).mintPosY, 146, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 152, gudt項目Data(C_売上店舗).mintPosY, 146, 20)
         cbo売上店舗F.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗F_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDownClosed
-        cbo売上店舗F.SetBounds(gudt項目Data(24).mintPosX + 277, gudt項目Data(24).mintPosY, 20, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 277, gudt項目Data(C_売上店舗).mintPosY, 20, 20)
         cbo売上店舗F.Refresh()
         Me.txt売上店舗T.Focus()
     End Sub
 
     Private Sub cbo売上店舗T_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDown
-        cbo売上店舗T.SetBounds(gudt項目Data(24).mintPosX + 320, gudt項目Data(24).mintPosY, 146, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 320, gudt項目Data(C_売上店舗).mintPosY, 146, 20)
         cbo売上店舗T.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗T_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDownClosed
-        cbo売上店舗T.SetBounds(gudt項目Data(24).mintPosX + 445, gudt項目Data(24).mintPosY, 20, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 445, gudt項目Data(C_売上店舗).mintPosY, 20, 20)
         cbo売上店舗T.Refresh()
         Me.txt売上店舗T.Focus()
         SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -621,7 +621,7 @@ Partial Public Class CustomerExtractForm
         lbl売上店舗F.Text = fncTenpo_Nm_Get(CInt(dr("CD")))
 
 
-        If gudt項目Data(24).mintCopyFlag = 1 Then
+        If gudt項目Data(C_売上店舗).mintCopyFlag = 1 Then
             txt売上店舗T.Text = txt売上店舗F.Text
             lbl売上店舗T.Text = lbl売上店舗F.Text
         End If
@@ -658,7 +658,7 @@ Partial Public Class CustomerExtractForm
         If Not (gblnChk_Cancel Or txt売上日付F.NnsErrValue) Then
 
             If txt売上日付F.Text = Nothing Then
-                txt売上日付F.Text = CType(gudt項目Data(23).mlngInitFrom, String)
+                txt売上日付F.Text = CType(gudt項目Data(C_売上日付).mlngInitFrom, String)
                 gblnERR_On = True
             End If
 
