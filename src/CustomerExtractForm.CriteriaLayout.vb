@@ -90,19 +90,19 @@ Partial Public Class CustomerExtractForm
                         ' dropdown +277, "から" +297, to field +320, to dropdown +445. With mintPosX
                         ' 10 they land at 162, 287, 307, 330 and 455. The caption itself sits at
                         ' 10 and must fit in the first 152 pixels.
-                        txt郵便番号F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo郵便番号F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl郵便番号から.Left = gudt項目Data(i).mintPosX + 297
-                        txt郵便番号T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo郵便番号T.Left = gudt項目Data(i).mintPosX + 445
+                        txt郵便番号F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo郵便番号F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl郵便番号から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt郵便番号T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo郵便番号T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         ' Note labels sit 21 pixels below the row under each field, at the same X
                         ' offsets as the fields. For example, mintPosY 40 puts them at 61. The
                         ' next row's mintPosY must leave room for them.
-                        lbl郵便番号F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl郵便番号T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl郵便番号F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl郵便番号T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl郵便番号F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl郵便番号T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl郵便番号F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl郵便番号T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         ' Both note labels are cleared so they start blank whatever text they held
                         ' before.
@@ -168,17 +168,17 @@ Partial Public Class CustomerExtractForm
                         cbo加入店舗T.Top = gudt項目Data(i).mintPosY
 
                         lbl加入店舗.Left = gudt項目Data(i).mintPosX
-                        txt加入店舗F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo加入店舗F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl加入店舗から.Left = gudt項目Data(i).mintPosX + 297
-                        txt加入店舗T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo加入店舗T.Left = gudt項目Data(i).mintPosX + 445
+                        txt加入店舗F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo加入店舗F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl加入店舗から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt加入店舗T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo加入店舗T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         ' Note labels 21 pixels below the fields at the from and to X offsets.
-                        lbl加入店舗F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl加入店舗T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl加入店舗F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl加入店舗T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl加入店舗F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl加入店舗T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl加入店舗F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl加入店舗T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl加入店舗F.Text = vbNullString
                         lbl加入店舗T.Text = vbNullString
@@ -222,17 +222,17 @@ Partial Public Class CustomerExtractForm
                         cbo担当者T.Top = gudt項目Data(i).mintPosY
 
                         lbl担当者.Left = gudt項目Data(i).mintPosX
-                        txt担当者F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo担当者F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl担当者から.Left = gudt項目Data(i).mintPosX + 297
-                        txt担当者T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo担当者T.Left = gudt項目Data(i).mintPosX + 445
+                        txt担当者F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo担当者F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl担当者から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt担当者T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo担当者T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         ' Notes go 21 pixels under the from and to fields.
-                        lbl担当者F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl担当者T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl担当者F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl担当者T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl担当者F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl担当者T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl担当者F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl担当者T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl担当者F.Text = vbNullString
                         lbl担当者T.Text = vbNullString
@@ -276,17 +276,17 @@ Partial Public Class CustomerExtractForm
                         cbo地区T.Top = gudt項目Data(i).mintPosY
 
                         lbl地区.Left = gudt項目Data(i).mintPosX
-                        txt地区F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo地区F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl地区から.Left = gudt項目Data(i).mintPosX + 297
-                        txt地区T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo地区T.Left = gudt項目Data(i).mintPosX + 445
+                        txt地区F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo地区F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl地区から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt地区T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo地区T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         ' Note labels go under the fields at +152 and +320.
-                        lbl地区F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl地区T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl地区F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl地区T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl地区F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl地区T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl地区F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl地区T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl地区F.Text = vbNullString
                         lbl地区T.Text = vbNullString
@@ -329,9 +329,9 @@ Partial Public Class CustomerExtractForm
                         txtランクT.Top = gudt項目Data(i).mintPosY
 
                         lblランク.Left = gudt項目Data(i).mintPosX
-                        txtランクF.Left = gudt項目Data(i).mintPosX + 152
-                        lblランクから.Left = gudt項目Data(i).mintPosX + 297
-                        txtランクT.Left = gudt項目Data(i).mintPosX + 320
+                        txtランクF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lblランクから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txtランクT.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lblランク.Visible = True
                         txtランクF.Visible = True
@@ -376,9 +376,9 @@ Partial Public Class CustomerExtractForm
                         txt商圏T.Top = gudt項目Data(i).mintPosY
 
                         lbl商圏.Left = gudt項目Data(i).mintPosX
-                        txt商圏F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl商圏から.Left = gudt項目Data(i).mintPosX + 297
-                        txt商圏T.Left = gudt項目Data(i).mintPosX + 320
+                        txt商圏F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl商圏から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt商圏T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl商圏.Visible = True
                         txt商圏F.Visible = True
@@ -411,9 +411,9 @@ Partial Public Class CustomerExtractForm
                         txt抽出リストT.Top = gudt項目Data(i).mintPosY
 
                         lbl抽出リスト.Left = gudt項目Data(i).mintPosX
-                        txt抽出リストF.Left = gudt項目Data(i).mintPosX + 152
-                        lbl抽出リストから.Left = gudt項目Data(i).mintPosX + 297
-                        txt抽出リストT.Left = gudt項目Data(i).mintPosX + 320
+                        txt抽出リストF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl抽出リストから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt抽出リストT.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl抽出リスト.Visible = True
                         txt抽出リストF.Visible = True
@@ -446,9 +446,9 @@ Partial Public Class CustomerExtractForm
                         txt誕生月T.Top = gudt項目Data(i).mintPosY
 
                         lbl誕生月.Left = gudt項目Data(i).mintPosX
-                        txt誕生月F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl誕生月から.Left = gudt項目Data(i).mintPosX + 297
-                        txt誕生月T.Left = gudt項目Data(i).mintPosX + 320
+                        txt誕生月F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl誕生月から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt誕生月T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl誕生月.Visible = True
                         txt誕生月F.Visible = True
@@ -482,14 +482,14 @@ Partial Public Class CustomerExtractForm
                         txt性別T.Top = gudt項目Data(i).mintPosY
 
                         lbl性別.Left = gudt項目Data(i).mintPosX
-                        txt性別F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl性別から.Left = gudt項目Data(i).mintPosX + 297
-                        txt性別T.Left = gudt項目Data(i).mintPosX + 320
+                        txt性別F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl性別から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt性別T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         ' The note is placed under the from field and cleared, so it stays blank
                         ' unless mintNoteFlag is 1.
-                        lbl性別Note.Top = gudt項目Data(i).mintPosY + 21
-                        lbl性別Note.Left = gudt項目Data(i).mintPosX + 152
+                        lbl性別Note.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl性別Note.Left = gudt項目Data(i).mintPosX + C_Left_A
                         lbl性別Note.Text = vbNullString
 
                         lbl性別.Visible = True
@@ -530,14 +530,14 @@ Partial Public Class CustomerExtractForm
                         txt結婚T.Top = gudt項目Data(i).mintPosY
 
                         lbl結婚.Left = gudt項目Data(i).mintPosX
-                        txt結婚F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl結婚から.Left = gudt項目Data(i).mintPosX + 297
-                        txt結婚T.Left = gudt項目Data(i).mintPosX + 320
+                        txt結婚F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl結婚から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt結婚T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         ' The note is placed under the from field and cleared, so a blank note is
                         ' the default.
-                        lbl結婚Note.Top = gudt項目Data(i).mintPosY + 21
-                        lbl結婚Note.Left = gudt項目Data(i).mintPosX + 152
+                        lbl結婚Note.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl結婚Note.Left = gudt項目Data(i).mintPosX + C_Left_A
                         lbl結婚Note.Text = vbNullString
 
 
@@ -578,9 +578,9 @@ Partial Public Class CustomerExtractForm
                         txt職業T.Top = gudt項目Data(i).mintPosY
 
                         lbl職業.Left = gudt項目Data(i).mintPosX
-                        txt職業F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl職業から.Left = gudt項目Data(i).mintPosX + 297
-                        txt職業T.Left = gudt項目Data(i).mintPosX + 320
+                        txt職業F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl職業から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt職業T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl職業.Visible = True
                         txt職業F.Visible = True
@@ -621,14 +621,14 @@ Partial Public Class CustomerExtractForm
                         txtDM発行T.Top = gudt項目Data(i).mintPosY
 
                         lblDM発行.Left = gudt項目Data(i).mintPosX
-                        txtDM発行F.Left = gudt項目Data(i).mintPosX + 152
-                        lblDM発行から.Left = gudt項目Data(i).mintPosX + 297
-                        txtDM発行T.Left = gudt項目Data(i).mintPosX + 320
+                        txtDM発行F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lblDM発行から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txtDM発行T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         ' The note is placed under the from field and cleared before the flag
                         ' check.
-                        lblDM発行Note.Top = gudt項目Data(i).mintPosY + 21
-                        lblDM発行Note.Left = gudt項目Data(i).mintPosX + 152
+                        lblDM発行Note.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lblDM発行Note.Left = gudt項目Data(i).mintPosX + C_Left_A
                         lblDM発行Note.Text = vbNullString
 
                         lblDM発行.Visible = True
@@ -671,12 +671,12 @@ Partial Public Class CustomerExtractForm
                         cbo入会日付T.Top = gudt項目Data(i).mintPosY
 
                         lbl入会日付.Left = gudt項目Data(i).mintPosX
-                        txt入会日付F.Left = gudt項目Data(i).mintPosX + 152
+                        txt入会日付F.Left = gudt項目Data(i).mintPosX + C_Left_A
                         ' Dropdowns sit at +277 and +445, right after the from and to fields.
-                        cbo入会日付F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl入会日付から.Left = gudt項目Data(i).mintPosX + 297
-                        txt入会日付T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo入会日付T.Left = gudt項目Data(i).mintPosX + 445
+                        cbo入会日付F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl入会日付から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt入会日付T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo入会日付T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         lbl入会日付.Visible = True
                         txt入会日付F.Visible = True
@@ -715,12 +715,12 @@ Partial Public Class CustomerExtractForm
                         cbo有効日付T.Top = gudt項目Data(i).mintPosY
 
                         lbl有効日付.Left = gudt項目Data(i).mintPosX
-                        txt有効日付F.Left = gudt項目Data(i).mintPosX + 152
+                        txt有効日付F.Left = gudt項目Data(i).mintPosX + C_Left_A
                         ' Dropdown offsets match the other date rows.
-                        cbo有効日付F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl有効日付から.Left = gudt項目Data(i).mintPosX + 297
-                        txt有効日付T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo有効日付T.Left = gudt項目Data(i).mintPosX + 445
+                        cbo有効日付F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl有効日付から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt有効日付T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo有効日付T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         lbl有効日付.Visible = True
                         txt有効日付F.Visible = True
@@ -757,11 +757,11 @@ Partial Public Class CustomerExtractForm
                         cbo集計期間T.Top = gudt項目Data(i).mintPosY
 
                         lbl集計期間.Left = gudt項目Data(i).mintPosX
-                        txt集計期間F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo集計期間F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl集計期間から.Left = gudt項目Data(i).mintPosX + 297
-                        txt集計期間T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo集計期間T.Left = gudt項目Data(i).mintPosX + 445
+                        txt集計期間F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo集計期間F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl集計期間から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt集計期間T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo集計期間T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         lbl集計期間.Visible = True
                         txt集計期間F.Visible = True
@@ -798,11 +798,11 @@ Partial Public Class CustomerExtractForm
                         cbo最終来店日T.Top = gudt項目Data(i).mintPosY
 
                         lbl最終来店日.Left = gudt項目Data(i).mintPosX
-                        txt最終来店日F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo最終来店日F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl最終来店日から.Left = gudt項目Data(i).mintPosX + 297
-                        txt最終来店日T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo最終来店日T.Left = gudt項目Data(i).mintPosX + 445
+                        txt最終来店日F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo最終来店日F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl最終来店日から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt最終来店日T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo最終来店日T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         lbl最終来店日.Visible = True
                         txt最終来店日F.Visible = True
@@ -837,9 +837,9 @@ Partial Public Class CustomerExtractForm
                         txt期間買上額T.Top = gudt項目Data(i).mintPosY
 
                         lbl期間買上額.Left = gudt項目Data(i).mintPosX
-                        txt期間買上額F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl期間買上額から.Left = gudt項目Data(i).mintPosX + 297
-                        txt期間買上額T.Left = gudt項目Data(i).mintPosX + 320
+                        txt期間買上額F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl期間買上額から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt期間買上額T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl期間買上額.Visible = True
                         txt期間買上額F.Visible = True
@@ -877,17 +877,17 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分1T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分1.Left = gudt項目Data(i).mintPosX
-                        txt自由区分1F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分1F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分1から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分1T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分1T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分1F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分1F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分1から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分1T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分1T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         ' Note labels go 21 pixels below the fields, aligned with them.
-                        lbl自由区分1F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分1T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分1F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分1T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分1F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分1T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分1F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分1T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分1F.Text = vbNullString
                         lbl自由区分1T.Text = vbNullString
@@ -945,16 +945,16 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分2T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分2.Left = gudt項目Data(i).mintPosX
-                        txt自由区分2F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分2F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分2から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分2T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分2T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分2F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分2F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分2から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分2T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分2T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl自由区分2F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分2T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分2F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分2T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分2F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分2T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分2F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分2T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分2F.Text = vbNullString
                         lbl自由区分2T.Text = vbNullString
@@ -1007,16 +1007,16 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分3T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分3.Left = gudt項目Data(i).mintPosX
-                        txt自由区分3F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分3F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分3から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分3T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分3T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分3F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分3F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分3から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分3T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分3T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl自由区分3F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分3T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分3F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分3T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分3F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分3T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分3F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分3T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分3F.Text = vbNullString
                         lbl自由区分3T.Text = vbNullString
@@ -1072,16 +1072,16 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分4T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分4.Left = gudt項目Data(i).mintPosX
-                        txt自由区分4F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分4F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分4から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分4T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分4T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分4F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分4F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分4から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分4T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分4T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl自由区分4F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分4T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分4F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分4T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分4F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分4T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分4F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分4T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分4F.Text = vbNullString
                         lbl自由区分4T.Text = vbNullString
@@ -1138,16 +1138,16 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分5T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分5.Left = gudt項目Data(i).mintPosX
-                        txt自由区分5F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分5F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分5から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分5T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分5T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分5F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分5F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分5から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分5T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分5T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl自由区分5F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分5T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分5F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分5T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分5F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分5T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分5F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分5T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分5F.Text = vbNullString
                         lbl自由区分5T.Text = vbNullString
@@ -1203,16 +1203,16 @@ Partial Public Class CustomerExtractForm
                         cbo自由区分6T.Top = gudt項目Data(i).mintPosY
 
                         lbl自由区分6.Left = gudt項目Data(i).mintPosX
-                        txt自由区分6F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo自由区分6F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl自由区分6から.Left = gudt項目Data(i).mintPosX + 297
-                        txt自由区分6T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo自由区分6T.Left = gudt項目Data(i).mintPosX + 445
+                        txt自由区分6F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo自由区分6F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl自由区分6から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt自由区分6T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo自由区分6T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl自由区分6F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分6T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl自由区分6F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl自由区分6T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl自由区分6F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分6T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl自由区分6F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl自由区分6T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl自由区分6F.Text = vbNullString
                         lbl自由区分6T.Text = vbNullString
@@ -1269,11 +1269,11 @@ Partial Public Class CustomerExtractForm
                         cbo売上日付T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上日付.Left = gudt項目Data(i).mintPosX
-                        txt売上日付F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上日付F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上日付から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上日付T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上日付T.Left = gudt項目Data(i).mintPosX + 445
+                        txt売上日付F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上日付F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上日付から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上日付T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上日付T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
                         lbl売上日付.Visible = True
                         txt売上日付F.Visible = True
@@ -1317,16 +1317,16 @@ Partial Public Class CustomerExtractForm
                         cbo売上店舗T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上店舗.Left = gudt項目Data(i).mintPosX
-                        txt売上店舗F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上店舗F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上店舗から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上店舗T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上店舗T.Left = gudt項目Data(i).mintPosX + 445
+                        txt売上店舗F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上店舗F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上店舗から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上店舗T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上店舗T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl売上店舗F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上店舗T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上店舗F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上店舗T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl売上店舗F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上店舗T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上店舗F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上店舗T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上店舗F.Text = vbNullString
                         lbl売上店舗T.Text = vbNullString
@@ -1395,16 +1395,16 @@ Partial Public Class CustomerExtractForm
                         cbo売上部門T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上部門.Left = gudt項目Data(i).mintPosX
-                        txt売上部門F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上部門F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上部門から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上部門T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上部門T.Left = gudt項目Data(i).mintPosX + 445
+                        txt売上部門F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上部門F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上部門から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上部門T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上部門T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl売上部門F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上部門T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上部門F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上部門T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl売上部門F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上部門T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上部門F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上部門T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上部門F.Text = vbNullString
                         lbl売上部門T.Text = vbNullString
@@ -1466,16 +1466,16 @@ Partial Public Class CustomerExtractForm
                         cbo売上商品T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上商品.Left = gudt項目Data(i).mintPosX
-                        txt売上商品F.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上商品F.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上商品から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上商品T.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上商品T.Left = gudt項目Data(i).mintPosX + 445
+                        txt売上商品F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上商品F.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上商品から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上商品T.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上商品T.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl売上商品F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上商品T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上商品F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上商品T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl売上商品F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上商品T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上商品F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上商品T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上商品F.Text = vbNullString
                         lbl売上商品T.Text = vbNullString
@@ -1519,9 +1519,9 @@ Partial Public Class CustomerExtractForm
                         txt売上金額T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上金額.Left = gudt項目Data(i).mintPosX
-                        txt売上金額F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上金額から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上金額T.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上金額F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上金額から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上金額T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上金額.Visible = True
                         txt売上金額F.Visible = True
@@ -1560,9 +1560,9 @@ Partial Public Class CustomerExtractForm
                         txt売上回数T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上回数.Left = gudt項目Data(i).mintPosX
-                        txt売上回数F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上回数から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上回数T.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上回数F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上回数から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上回数T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上回数.Visible = True
                         txt売上回数F.Visible = True
@@ -1592,9 +1592,9 @@ Partial Public Class CustomerExtractForm
                         txt売上PST.Top = gudt項目Data(i).mintPosY
 
                         lbl売上PS.Left = gudt項目Data(i).mintPosX
-                        txt売上PSF.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上PSから.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上PST.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上PSF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上PSから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上PST.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上PS.Visible = True
                         txt売上PSF.Visible = True
@@ -1624,9 +1624,9 @@ Partial Public Class CustomerExtractForm
                         txt売上属性T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上属性.Left = gudt項目Data(i).mintPosX
-                        txt売上属性F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上属性から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上属性T.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上属性F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上属性から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上属性T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上属性.Visible = True
                         txt売上属性F.Visible = True
@@ -1659,15 +1659,15 @@ Partial Public Class CustomerExtractForm
                         txt売上ゾーンT.Top = gudt項目Data(i).mintPosY
                         cbo売上ゾーンT.Top = gudt項目Data(i).mintPosY
                         lbl売上ゾーン.Left = gudt項目Data(i).mintPosX
-                        txt売上ゾーンF.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上ゾーンF.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上ゾーンから.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上ゾーンT.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上ゾーンT.Left = gudt項目Data(i).mintPosX + 445
-                        lbl売上ゾーンF.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上ゾーンT.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上ゾーンF.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上ゾーンT.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上ゾーンF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上ゾーンF.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上ゾーンから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上ゾーンT.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上ゾーンT.Left = gudt項目Data(i).mintPosX + C_Left_E
+                        lbl売上ゾーンF.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上ゾーンT.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上ゾーンF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上ゾーンT.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上ゾーンF.Text = vbNullString
                         lbl売上ゾーンT.Text = vbNullString
@@ -1715,9 +1715,9 @@ Partial Public Class CustomerExtractForm
                         txtポイントT.Top = gudt項目Data(i).mintPosY
 
                         lblポイント.Left = gudt項目Data(i).mintPosX
-                        txtポイントF.Left = gudt項目Data(i).mintPosX + 152
-                        lblポイントから.Left = gudt項目Data(i).mintPosX + 297
-                        txtポイントT.Left = gudt項目Data(i).mintPosX + 320
+                        txtポイントF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lblポイントから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txtポイントT.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lblポイント.Visible = True
                         txtポイントF.Visible = True
@@ -1757,9 +1757,9 @@ Partial Public Class CustomerExtractForm
                         txt顧客T.Top = gudt項目Data(i).mintPosY
 
                         lbl顧客.Left = gudt項目Data(i).mintPosX
-                        txt顧客F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl顧客から.Left = gudt項目Data(i).mintPosX + 297
-                        txt顧客T.Left = gudt項目Data(i).mintPosX + 320
+                        txt顧客F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl顧客から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt顧客T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl顧客.Visible = True
                         txt顧客F.Visible = True
@@ -1794,14 +1794,14 @@ Partial Public Class CustomerExtractForm
                         txt売上品番T.Top = gudt項目Data(i).mintPosY
 
                         lbl売上品番.Left = gudt項目Data(i).mintPosX
-                        txt売上品番F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上品番から.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上品番T.Left = gudt項目Data(i).mintPosX + 320
+                        txt売上品番F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上品番から.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上品番T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
-                        lbl売上品番F.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上品番T.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上品番F.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上品番T.Left = gudt項目Data(i).mintPosX + 320
+                        lbl売上品番F.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上品番T.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上品番F.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上品番T.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上品番F.Text = vbNullString
                         lbl売上品番T.Text = vbNullString
@@ -1848,10 +1848,10 @@ Partial Public Class CustomerExtractForm
                         cbo発行店舗.Top = gudt項目Data(i).mintPosY
 
                         lbl発行店舗.Left = gudt項目Data(i).mintPosX
-                        txt発行店舗.Left = gudt項目Data(i).mintPosX + 152
-                        cbo発行店舗.Left = gudt項目Data(i).mintPosX + 277
+                        txt発行店舗.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo発行店舗.Left = gudt項目Data(i).mintPosX + C_Left_B
                         lbl発行店舗名.Top = gudt項目Data(i).mintPosY
-                        lbl発行店舗名.Left = gudt項目Data(i).mintPosX + 297
+                        lbl発行店舗名.Left = gudt項目Data(i).mintPosX + C_Left_C
 
                         lbl発行店舗名.Text = vbNullString
 
@@ -1886,16 +1886,16 @@ Partial Public Class CustomerExtractForm
                         cbo売上メーカーT.Top = gudt項目Data(i).mintPosY
 
                         lbl売上メーカー.Left = gudt項目Data(i).mintPosX
-                        txt売上メーカーF.Left = gudt項目Data(i).mintPosX + 152
-                        cbo売上メーカーF.Left = gudt項目Data(i).mintPosX + 277
-                        lbl売上メーカーから.Left = gudt項目Data(i).mintPosX + 297
-                        txt売上メーカーT.Left = gudt項目Data(i).mintPosX + 320
-                        cbo売上メーカーT.Left = gudt項目Data(i).mintPosX + 445
+                        txt売上メーカーF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        cbo売上メーカーF.Left = gudt項目Data(i).mintPosX + C_Left_B
+                        lbl売上メーカーから.Left = gudt項目Data(i).mintPosX + C_Left_C
+                        txt売上メーカーT.Left = gudt項目Data(i).mintPosX + C_Left_D
+                        cbo売上メーカーT.Left = gudt項目Data(i).mintPosX + C_Left_E
 
-                        lbl売上メーカーF.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上メーカーT.Top = gudt項目Data(i).mintPosY + 21
-                        lbl売上メーカーF.Left = gudt項目Data(i).mintPosX + 152
-                        lbl売上メーカーT.Left = gudt項目Data(i).mintPosX + 320
+                        lbl売上メーカーF.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上メーカーT.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        lbl売上メーカーF.Left = gudt項目Data(i).mintPosX + C_Left_A
+                        lbl売上メーカーT.Left = gudt項目Data(i).mintPosX + C_Left_D
 
                         lbl売上メーカーF.Text = vbNullString
                         lbl売上メーカーT.Text = vbNullString

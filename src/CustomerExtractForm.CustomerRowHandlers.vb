@@ -158,7 +158,7 @@ Partial Public Class CustomerExtractForm
             cbo加入店舗T.DropDown, cbo担当者T.DropDown, cbo地区T.DropDown, cbo自由区分1T.DropDown, cbo自由区分2T.DropDown, _
             cbo自由区分3T.DropDown, cbo自由区分4T.DropDown, cbo自由区分5T.DropDown, cbo自由区分6T.DropDown
         With gudt項目Data((CInt(sender.Tag) + 1) \ 2)
-            sender.SetBounds(.mintPosX + If(CInt(sender.Tag) Mod 2 = 1, C_Left_A, C_Left_D), .mintPosY, 146, 20)
+            sender.SetBounds(.mintPosX + If(CInt(sender.Tag) Mod 2 = 1, C_Left_A, C_Left_D), .mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         End With
         sender.MaxDropDownItems = 10
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class CustomerExtractForm
             cbo自由区分5T.DropDownClosed, cbo自由区分6T.DropDownClosed
         Dim intItem As Integer = (CInt(sender.Tag) + 1) \ 2
         With gudt項目Data(intItem)
-            sender.SetBounds(.mintPosX + If(CInt(sender.Tag) Mod 2 = 1, C_Left_B, C_Left_E), .mintPosY, 20, 20)
+            sender.SetBounds(.mintPosX + If(CInt(sender.Tag) Mod 2 = 1, C_Left_B, C_Left_E), .mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         End With
         sender.Refresh()
         gcntTextBox(intItem * 2).Focus()

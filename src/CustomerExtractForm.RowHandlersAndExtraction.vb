@@ -243,7 +243,7 @@ Partial Public Class CustomerExtractForm
 
         ' While the list is open, the combo is widened to 146 px at +152. Its right edge at 298
         ' lines up with the 20-px button at +277, whose right edge is at 297.
-        cbo売上部門F.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + 152), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, 146, 20)
+        cbo売上部門F.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + C_Left_A), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上部門F.MaxDropDownItems = 10
     End Sub
 
@@ -251,7 +251,7 @@ Partial Public Class CustomerExtractForm
 
         ' This shrinks the combo back to a 20-px button at the same right edge. Focus then moves
         ' to the To box.
-        cbo売上部門F.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + 277), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, 20, 20)
+        cbo売上部門F.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + C_Left_B), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上部門F.Refresh()
         Me.txt売上部門T.Focus()
     End Sub
@@ -259,14 +259,14 @@ Partial Public Class CustomerExtractForm
     Private Sub cbo売上部門T_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo売上部門T.DropDown
 
         ' Same layout as the From combo, moved right: 320+146 = 466 and 445+20 = 465.
-        cbo売上部門T.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + 320), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, 146, 20)
+        cbo売上部門T.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + C_Left_D), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上部門T.MaxDropDownItems = 10
 
     End Sub
 
     Private Sub cbo売上部門T_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo売上部門T.DropDownClosed
 
-        cbo売上部門T.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + 445), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, 20, 20)
+        cbo売上部門T.SetBounds((gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosX + C_Left_E), gudt項目Data(EM_KTDB_PARA.p売上部門).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上部門T.Refresh()
         ' Focus goes to the To box first, so SelectNextControl moves on to the control after it in
         ' tab order.
@@ -653,13 +653,13 @@ Partial Public Class CustomerExtractForm
 
     Private Sub cbo発行店舗_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo発行店舗.DropDown
 
-        cbo発行店舗.SetBounds((gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosX + 152), gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosY, 146, 20)
+        cbo発行店舗.SetBounds((gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosX + C_Left_A), gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo発行店舗.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo発行店舗_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo発行店舗.DropDownClosed
 
-        cbo発行店舗.SetBounds((gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosX + 277), gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosY, 20, 20)
+        cbo発行店舗.SetBounds((gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosX + C_Left_B), gudt項目Data(EM_KTDB_PARA.p発行店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo発行店舗.Refresh()
     End Sub
 

@@ -174,12 +174,12 @@ Partial Public Class CustomerExtractForm
         ' While the list is open the combo widens to 146 px at PosX+152. On close it shrinks to a
         ' 20 px button at PosX+277, so the button ends where the wide box ended. With PosX 100,
         ' open spans 252–398 and closed spans 377–397.
-        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 152, gudt項目Data(C_売上メーカー).mintPosY, 146, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + C_Left_A, gudt項目Data(C_売上メーカー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上メーカーF.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーF_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーF.DropDownClosed
-        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 277, gudt項目Data(C_売上メーカー).mintPosY, 20, 20)
+        cbo売上メーカーF.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + C_Left_B, gudt項目Data(C_売上メーカー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上メーカーF.Refresh()
         Me.txt売上メーカーT.Focus()
     End Sub
@@ -187,12 +187,12 @@ Partial Public Class CustomerExtractForm
     Private Sub cbo売上メーカーT_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDown
         ' Same widen/shrink scheme as the From combo, shifted right: open at PosX+320 (width 146),
         ' closed at PosX+445 (width 20).
-        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 320, gudt項目Data(C_売上メーカー).mintPosY, 146, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + C_Left_D, gudt項目Data(C_売上メーカー).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上メーカーT.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上メーカーT_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上メーカーT.DropDownClosed
-        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + 445, gudt項目Data(C_売上メーカー).mintPosY, 20, 20)
+        cbo売上メーカーT.SetBounds(gudt項目Data(C_売上メーカー).mintPosX + C_Left_E, gudt項目Data(C_売上メーカー).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上メーカーT.Refresh()
         Me.txt売上メーカーT.Focus()
         ' Focus goes to the To box first so that SelectNextControl moves on from it to the next
@@ -590,23 +590,23 @@ Partial Public Class CustomerExtractForm
     End Sub
 
     Private Sub cbo売上店舗F_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDown
-        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 152, gudt項目Data(C_売上店舗).mintPosY, 146, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + C_Left_A, gudt項目Data(C_売上店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上店舗F.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗F_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗F.DropDownClosed
-        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 277, gudt項目Data(C_売上店舗).mintPosY, 20, 20)
+        cbo売上店舗F.SetBounds(gudt項目Data(C_売上店舗).mintPosX + C_Left_B, gudt項目Data(C_売上店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上店舗F.Refresh()
         Me.txt売上店舗T.Focus()
     End Sub
 
     Private Sub cbo売上店舗T_DropDown(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDown
-        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 320, gudt項目Data(C_売上店舗).mintPosY, 146, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + C_Left_D, gudt項目Data(C_売上店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo売上店舗T.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo売上店舗T_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cbo売上店舗T.DropDownClosed
-        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + 445, gudt項目Data(C_売上店舗).mintPosY, 20, 20)
+        cbo売上店舗T.SetBounds(gudt項目Data(C_売上店舗).mintPosX + C_Left_E, gudt項目Data(C_売上店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo売上店舗T.Refresh()
         Me.txt売上店舗T.Focus()
         SelectNextControl(Me.ActiveControl, True, True, True, True)

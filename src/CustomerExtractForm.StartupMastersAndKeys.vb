@@ -212,8 +212,8 @@ Partial Public Class CustomerExtractForm
             lblKara.SetBounds(.mintPosX + C_Left_C, .mintPosY, lblKara.Width, lblKara.Height)
             txtT.SetBounds(.mintPosX + C_Left_D, .mintPosY, txtT.Width, txtT.Height)
             btnSel.SetBounds(.mintPosX + C_Left_E + C_ComboBoxWidth_Org + 8, .mintPosY - 2, btnSel.Width, btnSel.Height)
-            lblF.SetBounds(.mintPosX + C_Left_A, .mintPosY + 21, lblF.Width, lblF.Height)
-            lblT.SetBounds(.mintPosX + C_Left_D, .mintPosY + 21, lblT.Width, lblT.Height)
+            lblF.SetBounds(.mintPosX + C_Left_A, .mintPosY + C_Top_A, lblF.Width, lblF.Height)
+            lblT.SetBounds(.mintPosX + C_Left_D, .mintPosY + C_Top_A, lblT.Width, lblT.Height)
             btnSel.Text = .mstrName
         End With
         lblF.Text = vbNullString
