@@ -92,13 +92,13 @@ Partial Public Class CustomerExtractForm
                         CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                 End With
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 txtT.Focus()
                 gblnERR_On = True
             Else
                 Call sub顧客名称_Set(txtT)
                 CntFP.mcntFPstrMsg = ""
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 gblnERR_On = False
             End If
         End If

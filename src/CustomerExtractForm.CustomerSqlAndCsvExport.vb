@@ -417,7 +417,7 @@ Partial Public Class CustomerExtractForm
                     '開始～終了　エラー
                     If .FncGET_MSG(16, 16) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
                 End With
-                Me.CntFP.cntsubFP_Disp(5)
+                Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt顧客T.Focus()
                 gblnERR_On = True
             End If
@@ -440,7 +440,7 @@ Partial Public Class CustomerExtractForm
             ' This prompt message is shown before the save dialog opens.
             If .FncGET_MSG(26, 26) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
         End With
-        Me.CntFP.cntsubFP_Disp(5)
+        Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
 
         'ＣＳＶファイルタイトル--保存先を開くタイトル
         gobjCommDB.mstrCSV_Write_Title = Replace(Replace(gHeaderTitle, "　", ""), " ", "") & "ＣＳＶ書出し"
@@ -480,7 +480,7 @@ Partial Public Class CustomerExtractForm
                     With gobjCommDB
                         If .FncGET_MSG(27, 27) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
                     End With
-                    Call Me.CntFP.cntsubFP_Disp(5)
+                    Call Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                     ' The folder is remembered only after the header, title and rows have all been
                     ' written.
                     gstrIniCSV_WRITE_PATHLast = gobjCommDB.mstrCSV_Write_Path
@@ -496,7 +496,7 @@ Partial Public Class CustomerExtractForm
             With gobjCommDB
                 If .FncGET_MSG(21, 21) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
             End With
-            Call Me.CntFP.cntsubFP_Disp(5)
+            Call Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
 
         ElseIf intCSV_WRITE_Status = 2 Then
 
@@ -504,7 +504,7 @@ Partial Public Class CustomerExtractForm
             With gobjCommDB
                 If .FncGET_MSG(22, 22) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
             End With
-            Call Me.CntFP.cntsubFP_Disp(5)
+            Call Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
 
         Else
 
@@ -512,7 +512,7 @@ Partial Public Class CustomerExtractForm
             With gobjCommDB
                 If .FncGET_MSG(20, 20) Then Me.CntFP.mcntFPstrMsg = .mstrMsg_1
             End With
-            Call Me.CntFP.cntsubFP_Disp(5)
+            Call Me.CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
 
         End If
 

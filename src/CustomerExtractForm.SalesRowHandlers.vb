@@ -131,14 +131,14 @@ Partial Public Class CustomerExtractForm
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt売上メーカーT.Focus()
                 gblnERR_On = True
             Else
                 lngMkr = CInt(txt売上メーカーT.Text)
                 lbl売上メーカーT.Text = fncMaker_Nm_Get(lngMkr)
                 CntFP.mcntFPstrMsg = ""
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 gblnERR_On = False
             End If
         End If
@@ -298,14 +298,14 @@ Partial Public Class CustomerExtractForm
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt売上品番T.Focus()
                 gblnERR_On = True
             Else
 
                 lbl売上品番T.Text = fncHINBAN_Nm_Get(txt売上品番T.Text)
                 CntFP.mcntFPstrMsg = ""
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 gblnERR_On = False
             End If
         End If
@@ -425,7 +425,7 @@ Partial Public Class CustomerExtractForm
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt売上回数T.Focus()
                 gblnERR_On = True
             End If
@@ -489,7 +489,7 @@ Partial Public Class CustomerExtractForm
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt売上属性T.Focus()
                 gblnERR_On = True
             End If
@@ -558,14 +558,14 @@ Partial Public Class CustomerExtractForm
                 If gobjCommDB.FncGET_MSG(16, 16) Then
                     CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
                 End If
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 Me.txt売上店舗T.Focus()
                 gblnERR_On = True
             Else
                 lngTenpo = CInt(txt売上店舗T.Text)
                 lbl売上店舗T.Text = fncTenpo_Nm_Get(lngTenpo)
                 CntFP.mcntFPstrMsg = ""
-                CntFP.cntsubFP_Disp(5)
+                CntFP.cntsubFP_Disp(EM_FKEY_FORM.EM_FKEY_BAS)
                 gblnERR_On = False
             End If
         End If
